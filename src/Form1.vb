@@ -2126,17 +2126,44 @@ Step11:
     End Sub
 
     Private Sub IFoundABugToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IFoundABugToolStripMenuItem.Click
-
+        MsgBox("Found a bug? Please let Calravia know what went wrong and what you did before it happened.", MsgBoxStyle.OkOnly, "I found a bug")
     End Sub
     Private Sub TestToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem1.Click
         Form2.Show()
     End Sub
 
+    ''' <summary>
+    ''' Shows every loadout that Save Setup wrote, in a scrolling window built here, oldest first.
+    ''' </summary>
     Private Sub SavedLoadoutsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SavedLoadoutsToolStripMenuItem.Click
-
+        Dim SavedFiles As String() = IO.Directory.GetFiles(IO.Directory.CreateDirectory(SavedLoadoutsFolder).FullName, "*.png")
+        Array.Sort(SavedFiles)
+        Dim SavedLoadouts As New Form With {.Text = "Saved Loadouts", .Size = New Size(820, 600)}
+        Dim Pictures As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
+        For Each SavedFile As String In SavedFiles
+            Pictures.Controls.Add(New PictureBox With {.Image = Image.FromFile(SavedFile), .Size = New Size(380, 312), .SizeMode = PictureBoxSizeMode.Zoom})
+        Next
+        SavedLoadouts.Controls.Add(Pictures)
+        SavedLoadouts.Show()
     End Sub
 
+    ''' <summary>
+    ''' Saves a picture of the window, and so of the loadout it shows, as a PNG named by the date
+    ''' and time, so that one save never overwrites another.
+    ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-
+        Dim Setup As New Bitmap(Width, Height)
+        DrawToBitmap(Setup, New Rectangle(0, 0, Width, Height))
+        Setup.Save(IO.Path.Combine(IO.Directory.CreateDirectory(SavedLoadoutsFolder).FullName, Date.Now.ToString("yyyy-MM-dd HH-mm-ss-fff") + ".png"), Imaging.ImageFormat.Png)
+        Setup.Dispose()
     End Sub
+
+    ''' <summary>
+    ''' Where Save Setup writes and Saved Loadouts reads, in the user's application-data folder.
+    ''' </summary>
+    Friend ReadOnly Property SavedLoadoutsFolder As String
+        Get
+            Return IO.Path.Combine(Application.UserAppDataPath, "Saved Loadouts")
+        End Get
+    End Property
 End Class
