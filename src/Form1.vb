@@ -1334,7 +1334,7 @@ Step11:
                                             GoTo Step11
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 10)
+                                                PurpleRnd = rnd.Next(1, 11)
                                             Loop While ValueRed.Contains(PurpleRnd) = False
                                             picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
                                         End If
@@ -1373,7 +1373,7 @@ Step11:
                                             GoTo Step11
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 10)
+                                                RedRnd = rnd.Next(1, 11)
                                             Loop While ValueRed.Contains(RedRnd) = False
                                             picMod3.Image = My.Resources.ResourceManager.GetObject("red_" + RedRnd.ToString)
                                         End If
