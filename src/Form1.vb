@@ -2152,8 +2152,11 @@ Step11:
     ''' and time, so that one save never overwrites another.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim Setup As New Bitmap(Width, Height)
-        DrawToBitmap(Setup, New Rectangle(0, 0, Width, Height))
+        Dim Setup As New Bitmap(ClientSize.Width, ClientSize.Height)
+        ' Mono's DrawToBitmap leaves out the child controls, so the picture is taken from the screen.
+        Using Shot As Graphics = Graphics.FromImage(Setup)
+            Shot.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
+        End Using
         Setup.Save(IO.Path.Combine(IO.Directory.CreateDirectory(SavedLoadoutsFolder).FullName, Date.Now.ToString("yyyy-MM-dd HH-mm-ss-fff") + ".png"), Imaging.ImageFormat.Png)
         Setup.Dispose()
     End Sub
