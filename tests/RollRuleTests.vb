@@ -76,6 +76,18 @@ Public Class RollRuleTests
                     Assert.NotEqual("red", Colour(Main.picMod2))
                     Assert.NotEqual("red", Colour(Main.picMod3))
                 Next
+                ' SMG 6's first variant redraws a blue slot, here as red when red 10 alone is enabled.
+                OnlyWeapon("WeapSMGNo", "WeapSMG", 10, 6)
+                Store(0, "ModsP", 5)
+                Store(0, "ModsY", 7)
+                Store(0, "ModsR", 9)
+                Store(1, "ModsPNo", "ModsYNo")
+                For Roll As Integer = 1 To 200
+                    Main.Button1.PerformClick()
+                    For Each Slot As PictureBox In {Main.picMod2, Main.picMod3}
+                        If Colour(Slot) = "red" Then Assert.Equal("red_10", Shown(Slot.Image))
+                    Next
+                Next
             End Sub)
     End Sub
 

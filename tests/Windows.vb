@@ -10,11 +10,15 @@ Imports System.Threading
 Friend Module Windows
     Private Loop_ As SynchronizationContext
 
-    ''' <summary>Runs Work on the window thread, from fresh default settings and no open window.</summary>
+    ''' <summary>
+    ''' Runs Work on the window thread, from fresh default settings and no open window. Work that
+    ''' has not ended in a minute, such as a roll that loops forever, fails the test.
+    ''' </summary>
     Sub Run(Work As Action)
         If Loop_ Is Nothing Then Start()
         Dim Failure As Exception = Nothing
-        Loop_.Send(Sub()
+        Dim Done As New ManualResetEvent(False)
+        Loop_.Post(Sub()
                        Try
                            For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
                                Open.Dispose()
@@ -27,7 +31,9 @@ Friend Module Windows
                        Catch Ex As Exception
                            Failure = Ex
                        End Try
+                       Done.Set()
                    End Sub, Nothing)
+        If Not Done.WaitOne(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The window thread has not ended the test's work in a minute.")
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 
