@@ -63,8 +63,9 @@ Public Class Form1
 
         'RESET MODS AND WEAPONS IF NOT SELECTED
         Dim ModNumAllowed As Integer
-        ' Starts at the four mod categories. Each category switched off below takes one away,
-        ' leaving the number of distinct categories the slots can share.
+        ' Starts at the four mod categories. Each category switched off or with no item enabled
+        ' below takes one away, leaving the number of distinct categories the slots can share. The
+        ' items are read too, since the No flags change only on a mouse move in the Inventory.
         Dim ModAmount As Integer = 4
 
         ' Reload re-reads the persisted settings, so saved changes count on the next click without
@@ -93,16 +94,16 @@ Public Class Form1
 
         My.Settings.Reload()
 
-        If My.Settings.ModsPNo = 1 Then
+        If My.Settings.ModsPNo = 1 Or (My.Settings.ModsP1 = 0 And My.Settings.ModsP2 = 0 And My.Settings.ModsP3 = 0 And My.Settings.ModsP4 = 0 And My.Settings.ModsP5 = 0) Then
             ModAmount -= 1
         End If
-        If My.Settings.ModsYNo = 1 Then
+        If My.Settings.ModsYNo = 1 Or (My.Settings.ModsY1 = 0 And My.Settings.ModsY2 = 0 And My.Settings.ModsY3 = 0 And My.Settings.ModsY4 = 0 And My.Settings.ModsY5 = 0 And My.Settings.ModsY6 = 0 And My.Settings.ModsY7 = 0) Then
             ModAmount -= 1
         End If
-        If My.Settings.ModsRNo = 1 Then
+        If My.Settings.ModsRNo = 1 Or (My.Settings.ModsR1 = 0 And My.Settings.ModsR2 = 0 And My.Settings.ModsR3 = 0 And My.Settings.ModsR4 = 0 And My.Settings.ModsR5 = 0 And My.Settings.ModsR6 = 0 And My.Settings.ModsR7 = 0 And My.Settings.ModsR8 = 0 And My.Settings.ModsR9 = 0 And My.Settings.ModsR10 = 0) Then
             ModAmount -= 1
         End If
-        If My.Settings.ModsBNo = 1 Then
+        If My.Settings.ModsBNo = 1 Or (My.Settings.ModsB1 = 0 And My.Settings.ModsB2 = 0 And My.Settings.ModsB3 = 0 And My.Settings.ModsB4 = 0 And My.Settings.ModsB5 = 0 And My.Settings.ModsB6 = 0 And My.Settings.ModsB7 = 0 And My.Settings.ModsB8 = 0 And My.Settings.ModsB9 = 0) Then
             ModAmount -= 1
         End If
 
@@ -426,15 +427,16 @@ SelectModsAgain:
             ' An excluded type stores its own type number and an allowed type stores 0. The draw
             ' below is 1 to 8, so a 0 never blocks anything. Example: with LMG and sniper excluded
             ' the checks are 0, 2, 0, 0, 0, 6, 0, 0, and TypeRnd is redrawn until it is neither 2
-            ' nor 6.
-            If My.Settings.WeapAssNo = 1 Then WeapAssCheck = 1 Else WeapAssCheck = 0
-            If My.Settings.WeapLMGNo = 1 Then WeapLMGCheck = 2 Else WeapLMGCheck = 0
-            If My.Settings.WeapRifleNo = 1 Then WeapRifleCheck = 3 Else WeapRifleCheck = 0
-            If My.Settings.WeapShotNo = 1 Then WeapShotCheck = 4 Else WeapShotCheck = 0
-            If My.Settings.WeapSMGNo = 1 Then WeapSMGCheck = 5 Else WeapSMGCheck = 0
-            If My.Settings.WeapSniperNo = 1 Then WeapSniperCheck = 6 Else WeapSniperCheck = 0
-            If My.Settings.WeapLegNo = 1 Then WeapLegCheck = 7 Else WeapLegCheck = 0
-            If My.Settings.WeapExNo = 1 Then WeapExCheck = 8 Else WeapExCheck = 0
+            ' nor 6. A type is excluded when its flag is set or none of its weapons is enabled, as
+            ' the mod categories are above.
+            If My.Settings.WeapAssNo = 1 Or (My.Settings.WeapAss1 = 0 And My.Settings.WeapAss2 = 0 And My.Settings.WeapAss3 = 0 And My.Settings.WeapAss4 = 0 And My.Settings.WeapAss5 = 0 And My.Settings.WeapAss6 = 0 And My.Settings.WeapAss7 = 0 And My.Settings.WeapAss8 = 0 And My.Settings.WeapAss9 = 0 And My.Settings.WeapAss10 = 0 And My.Settings.WeapAss11 = 0) Then WeapAssCheck = 1 Else WeapAssCheck = 0
+            If My.Settings.WeapLMGNo = 1 Or (My.Settings.WeapLMG1 = 0 And My.Settings.WeapLMG2 = 0 And My.Settings.WeapLMG3 = 0 And My.Settings.WeapLMG4 = 0 And My.Settings.WeapLMG5 = 0 And My.Settings.WeapLMG6 = 0 And My.Settings.WeapLMG7 = 0) Then WeapLMGCheck = 2 Else WeapLMGCheck = 0
+            If My.Settings.WeapRifleNo = 1 Or (My.Settings.WeapRifle1 = 0 And My.Settings.WeapRifle2 = 0 And My.Settings.WeapRifle3 = 0 And My.Settings.WeapRifle4 = 0 And My.Settings.WeapRifle5 = 0 And My.Settings.WeapRifle6 = 0) Then WeapRifleCheck = 3 Else WeapRifleCheck = 0
+            If My.Settings.WeapShotNo = 1 Or (My.Settings.WeapShot1 = 0 And My.Settings.WeapShot2 = 0 And My.Settings.WeapShot3 = 0 And My.Settings.WeapShot4 = 0 And My.Settings.WeapShot5 = 0) Then WeapShotCheck = 4 Else WeapShotCheck = 0
+            If My.Settings.WeapSMGNo = 1 Or (My.Settings.WeapSMG1 = 0 And My.Settings.WeapSMG2 = 0 And My.Settings.WeapSMG3 = 0 And My.Settings.WeapSMG4 = 0 And My.Settings.WeapSMG5 = 0 And My.Settings.WeapSMG6 = 0 And My.Settings.WeapSMG7 = 0 And My.Settings.WeapSMG8 = 0 And My.Settings.WeapSMG9 = 0 And My.Settings.WeapSMG10 = 0) Then WeapSMGCheck = 5 Else WeapSMGCheck = 0
+            If My.Settings.WeapSniperNo = 1 Or (My.Settings.WeapSniper1 = 0 And My.Settings.WeapSniper2 = 0 And My.Settings.WeapSniper3 = 0 And My.Settings.WeapSniper4 = 0 And My.Settings.WeapSniper5 = 0) Then WeapSniperCheck = 6 Else WeapSniperCheck = 0
+            If My.Settings.WeapLegNo = 1 Or (My.Settings.WeapLegPrim1 = 0 And My.Settings.WeapLegPrim2 = 0 And My.Settings.WeapLegPrim3 = 0 And My.Settings.WeapLegPrim4 = 0 And My.Settings.WeapLegPrim5 = 0 And My.Settings.WeapLegPrim6 = 0 And My.Settings.WeapLegPrim7 = 0 And My.Settings.WeapLegPrim8 = 0 And My.Settings.WeapLegPrim9 = 0) Then WeapLegCheck = 7 Else WeapLegCheck = 0
+            If My.Settings.WeapExNo = 1 Or (My.Settings.WeapEx1 = 0 And My.Settings.WeapEx2 = 0) Then WeapExCheck = 8 Else WeapExCheck = 0
 
             ' With every type excluded TypeRnd stays 0. Hard mode then matches no case, and Step11
             ' shows None.

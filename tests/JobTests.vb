@@ -117,6 +117,17 @@ Public Class JobTests
                 Store(0, "WeapAss", 11)
                 Store(0, "ModsP", 5)
                 Dim Main As Form1 = ShownForm1()
+                Dim RollsSkipThem = Sub()
+                                        For Roll As Integer = 1 To 40
+                                            Main.Button1.PerformClick()
+                                            Assert.StartsWith("lmg_", Shown(Main.picWeapon.Image))
+                                            For Each Slot As PictureBox In {Main.picMod1, Main.picMod2, Main.picMod3}
+                                                Assert.DoesNotContain("purple", Shown(Slot.Image))
+                                            Next
+                                        Next
+                                    End Sub
+                ' Before any mouse move the flags are still 0, and the roll skips the groups all the same.
+                RollsSkipThem()
                 Main.Button2.PerformClick()
                 MouseMove(Inventory.TabPage9)
                 MouseMove(Inventory.TabPage1)
@@ -125,13 +136,7 @@ Public Class JobTests
                 Assert.Equal(1, Stored.WeapAssNo)
                 Assert.Equal(1, Stored.ModsPNo)
                 Assert.Equal(0, Stored.ModsYNo)
-                For Roll As Integer = 1 To 40
-                    Main.Button1.PerformClick()
-                    Assert.StartsWith("lmg_", Shown(Main.picWeapon.Image))
-                    For Each Slot As PictureBox In {Main.picMod1, Main.picMod2, Main.picMod3}
-                        Assert.DoesNotContain("purple", Shown(Slot.Image))
-                    Next
-                Next
+                RollsSkipThem()
             End Sub)
     End Sub
 

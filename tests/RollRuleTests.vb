@@ -25,13 +25,15 @@ Public Class RollRuleTests
                     Assert.Equal(3, Colours.Distinct().Count())
                     Assert.All(Colours, Sub(Picked) Assert.Contains(Picked, {"yellow", "red", "blue"}))
                 Next
-                ' Two usable colours leave the third slot out.
-                Store(1, "ModsPNo", "ModsBNo")
+                ' Two usable colours leave the third slot out, whether or not their flags were set.
                 Store(0, "ModsB", 9)
-                For Roll As Integer = 1 To 20
-                    Main.Button1.PerformClick()
-                    Assert.Equal({"red", "yellow"}, {Colour(Main.picMod1), Colour(Main.picMod2)}.OrderBy(Function(Picked) Picked))
-                    Assert.Equal("None", Shown(Main.picMod3.Image))
+                For Each Flag As Integer In {1, 0}
+                    Store(Flag, "ModsPNo", "ModsBNo")
+                    For Roll As Integer = 1 To 20
+                        Main.Button1.PerformClick()
+                        Assert.Equal({"red", "yellow"}, {Colour(Main.picMod1), Colour(Main.picMod2)}.OrderBy(Function(Picked) Picked))
+                        Assert.Equal("None", Shown(Main.picMod3.Image))
+                    Next
                 Next
             End Sub)
     End Sub
