@@ -941,6 +941,7 @@ SelectModsAgain:
                         End If
                     End If
 
+                Case "5"
                     If TypeRnd = "5" Then
                         If PrimRnd = "1" And (RandmodY = "4" Or RandmodR = "4") Then
                             ModRefresh = rnd.Next(1, 3)
