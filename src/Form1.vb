@@ -805,7 +805,7 @@ SelectModsAgain:
 
             Select Case SectionRnd
                 Case "1"
-                    If StatWeapon = True Then
+                    If StatWeapon = True And StatMod1 = True And StatMod2 = True And StatMod3 = True Then
                         picWeapon.Image = My.Resources.Empty
                         picMod1.Image = My.Resources.Empty
                         picMod2.Image = My.Resources.Empty
