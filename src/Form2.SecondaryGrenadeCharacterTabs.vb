@@ -2,6 +2,121 @@ Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Ordinary secondary picks are counted in SecNo, which the TabPage15 mouse-move handler
+    ''' recomputes together with the legendary secondaries.
+    ''' </summary>
+    Private Sub picSecondary1_Click(sender As Object, e As EventArgs) Handles picSecondary1.Click
+        My.Settings.Reload()
+        If My.Settings.Sec1 = 0 Then
+            picSecondary1.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec1 = 1
+        Else
+            picSecondary1.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec1 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary2_Click(sender As Object, e As EventArgs) Handles picSecondary2.Click
+        My.Settings.Reload()
+        If My.Settings.Sec2 = 0 Then
+            picSecondary2.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec2 = 1
+        Else
+            picSecondary2.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec2 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary3_Click(sender As Object, e As EventArgs) Handles picSecondary3.Click
+        My.Settings.Reload()
+        If My.Settings.Sec3 = 0 Then
+            picSecondary3.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec3 = 1
+        Else
+            picSecondary3.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec3 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary4_Click(sender As Object, e As EventArgs) Handles picSecondary4.Click
+        My.Settings.Reload()
+        If My.Settings.Sec4 = 0 Then
+            picSecondary4.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec4 = 1
+        Else
+            picSecondary4.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec4 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary5_Click(sender As Object, e As EventArgs) Handles picSecondary5.Click
+        My.Settings.Reload()
+        If My.Settings.Sec5 = 0 Then
+            picSecondary5.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec5 = 1
+        Else
+            picSecondary5.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec5 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary6_Click(sender As Object, e As EventArgs) Handles picSecondary6.Click
+        My.Settings.Reload()
+        If My.Settings.Sec6 = 0 Then
+            picSecondary6.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec6 = 1
+        Else
+            picSecondary6.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec6 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary7_Click(sender As Object, e As EventArgs) Handles picSecondary7.Click
+        My.Settings.Reload()
+        If My.Settings.Sec7 = 0 Then
+            picSecondary7.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec7 = 1
+        Else
+            picSecondary7.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec7 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary8_Click(sender As Object, e As EventArgs) Handles picSecondary8.Click
+        My.Settings.Reload()
+        If My.Settings.Sec8 = 0 Then
+            picSecondary8.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec8 = 1
+        Else
+            picSecondary8.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec8 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary9_Click(sender As Object, e As EventArgs) Handles picSecondary9.Click
+        My.Settings.Reload()
+        If My.Settings.Sec9 = 0 Then
+            picSecondary9.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec9 = 1
+        Else
+            picSecondary9.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec9 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+    Private Sub picSecondary10_Click(sender As Object, e As EventArgs) Handles picSecondary10.Click
+        My.Settings.Reload()
+        If My.Settings.Sec10 = 0 Then
+            picSecondary10.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
+            My.Settings.Sec10 = 1
+        Else
+            picSecondary10.BackgroundImage = My.Resources.Background_ModBorderThick
+            My.Settings.Sec10 = 0
+        End If
+        My.Settings.Save()
+    End Sub
+
+    ''' <summary>
     ''' Every toggle below takes the same steps: reload, flip, repaint, save. Reload comes first so
     ''' the flip starts from the stored value. Any unsaved in-memory change to any setting is
     ''' dropped here. Save comes last, so each click is persisted on its own.
@@ -345,89 +460,5 @@ Partial Public Class Form2
         ' One save covers both team flags, so they are persisted together.
         My.Settings.Save()
 
-    End Sub
-
-
-    ''' <summary>
-    ''' Clears a fixed list of thirteen picks across mods, secondaries, grenades and both character
-    ''' teams, and leaves every other pick as it was. Each value and its border are reset as a pair.
-    ''' SecNo, NadeNo, CharGreenNo and CharBlueNo are not recomputed here; they catch up on the next
-    ''' mouse move over their tab page.
-    ''' </summary>
-    Private Sub ButtonNoR195_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNoR195.Click
-        ' Reload before the writes so the single Save below persists the untouched settings at
-        ' their stored values.
-        My.Settings.Reload()
-        My.Settings.ModsP4 = 0
-        picModP4.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.ModsP5 = 0
-        picModP5.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.ModsY1 = 0
-        picModY1.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.ModsR10 = 0
-        picModR10.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.Sec11 = 0
-        picSecondary11.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.Nade3 = 0
-        picNade3.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.Nade4 = 0
-        picNade4.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.Nade5 = 0
-        picNade5.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.CharGreen4 = 0
-        picCharGreen4.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.CharGreen5 = 0
-        picCharGreen5.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.CharBlue4 = 0
-        picCharBlue4.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.CharBlue5 = 0
-        picCharBlue5.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.CharBlue6 = 0
-        picCharBlue6.BackgroundImage = My.Resources.Background_ModBorderThick
-        My.Settings.Save()
-    End Sub
-
-    ''' <summary>
-    ''' The three mode switches below change the picture's foreground Image, not the BackgroundImage
-    ''' border used by the item pictures.
-    ''' </summary>
-    Private Sub picEmptyMods_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picEmptyMods.Click
-        My.Settings.Reload()
-        If My.Settings.EmptyMods = 0 Then
-            picEmptyMods.Image = My.Resources.emptymodsselected
-            My.Settings.EmptyMods = 1
-        Else
-            picEmptyMods.Image = My.Resources.emptymods
-            My.Settings.EmptyMods = 0
-        End If
-        My.Settings.Save()
-    End Sub
-
-    Private Sub picChallenges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picChallenges.Click
-        My.Settings.Reload()
-        If My.Settings.Challenges = 0 Then
-            picChallenges.Image = My.Resources.challengesselected
-            My.Settings.Challenges = 1
-        Else
-            picChallenges.Image = My.Resources.challenges
-            My.Settings.Challenges = 0
-        End If
-        My.Settings.Save()
-    End Sub
-
-    Private Sub picHardMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picHardMode.Click
-        My.Settings.Reload()
-        If My.Settings.HardMode = 0 Then
-            picHardMode.Image = My.Resources.hardmodeselected
-            My.Settings.HardMode = 1
-            ' MsgBox is modal, so the Save below runs only after the warning is dismissed; until
-            ' then the new value exists only in memory. The warning appears only when switching
-            ' on, not when switching off.
-            MsgBox("Warning! Hardmode is very experimental and it currently ignores all settings made above, use at own risk!", MsgBoxStyle.OkOnly, "Warning!")
-        Else
-            picHardMode.Image = My.Resources.hardmode
-            My.Settings.HardMode = 0
-        End If
-        My.Settings.Save()
     End Sub
 End Class

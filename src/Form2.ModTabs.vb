@@ -461,57 +461,5 @@ Partial Public Class Form2
         My.Settings.Save()
     End Sub
 
-    ''' <summary>
-    ''' Weapon class pictures reuse the mod border images and the same 0/1 toggle, and are stored in
-    ''' WeapAss1 to WeapAss4.
-    ''' </summary>
-    Private Sub picAss1_Click(sender As Object, e As EventArgs) Handles picAss1.Click
-        My.Settings.Reload()
-        If My.Settings.WeapAss1 = 0 Then
-            picAss1.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
-            My.Settings.WeapAss1 = 1
-        Else
-            picAss1.BackgroundImage = My.Resources.Background_ModBorderThick
-            My.Settings.WeapAss1 = 0
-        End If
-        My.Settings.Save()
-    End Sub
-
-    Private Sub picAss2_Click(sender As Object, e As EventArgs) Handles picAss2.Click
-        My.Settings.Reload()
-        If My.Settings.WeapAss2 = 0 Then
-            picAss2.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
-            My.Settings.WeapAss2 = 1
-        Else
-            picAss2.BackgroundImage = My.Resources.Background_ModBorderThick
-            My.Settings.WeapAss2 = 0
-        End If
-        My.Settings.Save()
-    End Sub
-
-    Private Sub picAss3_Click(sender As Object, e As EventArgs) Handles picAss3.Click
-        My.Settings.Reload()
-        If My.Settings.WeapAss3 = 0 Then
-            picAss3.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
-            My.Settings.WeapAss3 = 1
-        Else
-            picAss3.BackgroundImage = My.Resources.Background_ModBorderThick
-            My.Settings.WeapAss3 = 0
-        End If
-        My.Settings.Save()
-    End Sub
-
-    Private Sub picAss4_Click(sender As Object, e As EventArgs) Handles picAss4.Click
-        My.Settings.Reload()
-        If My.Settings.WeapAss4 = 0 Then
-            picAss4.BackgroundImage = My.Resources.Background_ModBorderSelectedThick
-            My.Settings.WeapAss4 = 1
-        Else
-            picAss4.BackgroundImage = My.Resources.Background_ModBorderThick
-            My.Settings.WeapAss4 = 0
-        End If
-        My.Settings.Save()
-    End Sub
-
 #End Region
 End Class
