@@ -37,9 +37,9 @@ Partial Class Form1
         Me.ChallengeLabel1 = New System.Windows.Forms.Label()
         Me.ChallengeLabel2 = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.TestToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TestToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TestToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.MoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InventoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.SavedLoadoutsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IFoundABugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -207,7 +207,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MoreToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
@@ -216,23 +216,23 @@ Partial Class Form1
         Me.MenuStrip1.TabIndex = 15
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'TestToolStripMenuItem
+        'MoreToolStripMenuItem
         '
-        Me.TestToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestToolStripMenuItem1, Me.TestToolStripMenuItem2, Me.SavedLoadoutsToolStripMenuItem})
-        Me.TestToolStripMenuItem.Name = "TestToolStripMenuItem"
-        Me.TestToolStripMenuItem.Size = New System.Drawing.Size(47, 20)
-        Me.TestToolStripMenuItem.Text = "More"
+        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InventoryToolStripMenuItem, Me.ToolStripSeparator1, Me.SavedLoadoutsToolStripMenuItem})
+        Me.MoreToolStripMenuItem.Name = "MoreToolStripMenuItem"
+        Me.MoreToolStripMenuItem.Size = New System.Drawing.Size(47, 20)
+        Me.MoreToolStripMenuItem.Text = "More"
         '
-        'TestToolStripMenuItem1
+        'InventoryToolStripMenuItem
         '
-        Me.TestToolStripMenuItem1.Name = "TestToolStripMenuItem1"
-        Me.TestToolStripMenuItem1.Size = New System.Drawing.Size(157, 22)
-        Me.TestToolStripMenuItem1.Text = "Inventory"
+        Me.InventoryToolStripMenuItem.Name = "InventoryToolStripMenuItem"
+        Me.InventoryToolStripMenuItem.Size = New System.Drawing.Size(157, 22)
+        Me.InventoryToolStripMenuItem.Text = "Inventory"
         '
-        'TestToolStripMenuItem2
+        'ToolStripSeparator1
         '
-        Me.TestToolStripMenuItem2.Name = "TestToolStripMenuItem2"
-        Me.TestToolStripMenuItem2.Size = New System.Drawing.Size(154, 6)
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(154, 6)
         '
         'SavedLoadoutsToolStripMenuItem
         '
@@ -323,12 +323,12 @@ Partial Class Form1
     Friend WithEvents ChallengeLabel1 As System.Windows.Forms.Label
     Friend WithEvents ChallengeLabel2 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TestToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InventoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IFoundABugToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents TestToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SavedLoadoutsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

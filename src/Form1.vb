@@ -2131,7 +2131,7 @@ Step11:
     Private Sub IFoundABugToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IFoundABugToolStripMenuItem.Click
         MsgBox("Found a bug? Please let Calravia know what went wrong and what you did before it happened.", MsgBoxStyle.OkOnly, "I found a bug")
     End Sub
-    Private Sub TestToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem1.Click
+    Private Sub InventoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InventoryToolStripMenuItem.Click
         Form2.Show()
     End Sub
 

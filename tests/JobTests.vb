@@ -82,7 +82,7 @@ Public Class JobTests
                 Assert.Equal("emptymods", Shown(Inventory.picEmptyMods.Image))
                 Inventory.Close()
                 Store(1, "ModsP2")
-                Main.TestToolStripMenuItem1.PerformClick()
+                Main.InventoryToolStripMenuItem.PerformClick()
                 Assert.True(Inventory.Visible)
                 Assert.Equal("Background_ModBorderSelectedThick", Shown(Inventory.picModP2.BackgroundImage))
             End Sub)
