@@ -20,7 +20,7 @@ Public Class Form1
     ''' Rolls a full loadout into the picture boxes. The steps run in a fixed order, and later steps
     ''' overwrite earlier images: mod categories for the three slots, the item in each slot,
     ''' primary, secondary, grenade, character mods, challenge text, the random blanking when empty
-    ''' mods are allowed, hard mode, and last the weapon rules at Step11. Moving a step changes
+    ''' mods are allowed, hard mode, and last the weapon rules. Moving a step changes
     ''' which picture wins.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -438,8 +438,8 @@ SelectModsAgain:
             If My.Settings.WeapLegNo = 1 Or (My.Settings.WeapLegPrim1 = 0 And My.Settings.WeapLegPrim2 = 0 And My.Settings.WeapLegPrim3 = 0 And My.Settings.WeapLegPrim4 = 0 And My.Settings.WeapLegPrim5 = 0 And My.Settings.WeapLegPrim6 = 0 And My.Settings.WeapLegPrim7 = 0 And My.Settings.WeapLegPrim8 = 0 And My.Settings.WeapLegPrim9 = 0) Then WeapLegCheck = 7 Else WeapLegCheck = 0
             If My.Settings.WeapExNo = 1 Or (My.Settings.WeapEx1 = 0 And My.Settings.WeapEx2 = 0) Then WeapExCheck = 8 Else WeapExCheck = 0
 
-            ' With every type excluded TypeRnd stays 0. Hard mode then matches no case, and Step11
-            ' shows None.
+            ' With every type excluded TypeRnd stays 0. Hard mode then matches no case, and the
+            ' weapon rules show None.
             If WeapAssCheck = 1 And WeapLMGCheck = 2 And WeapRifleCheck = 3 And WeapShotCheck = 4 And WeapSMGCheck = 5 And WeapSniperCheck = 6 And WeapLegCheck = 7 And WeapExCheck = 8 Then
                 TypeRnd = 0
             Else
@@ -469,9 +469,9 @@ SelectModsAgain:
                             PrimRnd = rnd.Next(1, 12)
                         Loop While PrimList.Contains(PrimRnd) = False
                         PrimList.Clear()
-                        ' PrimRnd keeps the weapon number. Hard mode and Step11 key their rules on
-                        ' TypeRnd together with PrimRnd, so these numbers must stay aligned with
-                        ' the resource suffixes.
+                        ' PrimRnd keeps the weapon number. Hard mode and the weapon rules key
+                        ' them on TypeRnd together with PrimRnd, so these numbers must stay
+                        ' aligned with the resource suffixes.
                         picWeapon.Image = My.Resources.ResourceManager.GetObject("asrifle_" + PrimRnd.ToString)
                     Case "2"
                         PrimList.Clear()
@@ -825,8 +825,8 @@ SelectModsAgain:
 
         End If
 
-        ' Hard mode runs after every picture is set and before Step11. It can replace rolled mods,
-        ' but the weapon rules at Step11 still override it.
+        ' Hard mode runs after every picture is set and before the weapon rules. It can replace
+        ' rolled mods, but the weapon rules still override it.
         If My.Settings.HardMode = 1 Then
             ' TypeRnd is 0 when the weapon is off or every type is excluded. Then only the general
             ' yellow rule after this Select applies.
@@ -1000,7 +1000,7 @@ SelectModsAgain:
 
 ' Jumps from the weapon rules land here. That way sectiontrue is recounted from the lists and the
 ' weapon rules run again on every retry.
-Step11:
+WeaponRules:
         ' sectiontrue counts the categories that have at least one enabled item, from 0 to 4.
         ' Example: with only purple and red items enabled it is 2.
         sectiontrue = 0
@@ -1044,11 +1044,11 @@ Step11:
                             If RandmodY = "1" Then
                                 If ValuePurple.Count = 0 Then
                                     ' Resetting the code to 3 keeps the test above true, so after
-                                    ' the jump to Step11 this slot is redrawn. The jump also
+                                    ' the jump to WeaponRules this slot is redrawn. The jump also
                                     ' re-runs the slot 3 redraw, because both sit inside the same
                                     ' block.
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 6)
@@ -1058,7 +1058,7 @@ Step11:
                             ElseIf RandmodY = "2" Then
                                 If ValueYellow.Count = 0 Then
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 8)
@@ -1068,7 +1068,7 @@ Step11:
                             ElseIf RandmodY = "3" Then
                                 If ValueBlue.Count = 0 Then
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 10)
@@ -1091,7 +1091,7 @@ Step11:
                             If RandmodR = "1" Then
                                 If ValuePurple.Count = 0 Then
                                     RandmodR = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         RedRnd = rnd.Next(1, 6)
@@ -1101,7 +1101,7 @@ Step11:
                             ElseIf RandmodR = "2" Then
                                 If ValueYellow.Count = 0 Then
                                     RandmodR = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         RedRnd = rnd.Next(1, 8)
@@ -1111,7 +1111,7 @@ Step11:
                             ElseIf RandmodR = "3" Then
                                 If ValueBlue.Count = 0 Then
                                     RandmodR = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         RedRnd = rnd.Next(1, 10)
@@ -1141,7 +1141,7 @@ Step11:
                                     ' Setting 1 keeps the test at the top of this block true, so
                                     ' the jump redraws the slot.
                                     RandmodY = 1
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 8)
@@ -1151,7 +1151,7 @@ Step11:
                             ElseIf RandmodY = "2" Then
                                 If ValueRed.Count = 0 Then
                                     RandmodY = 1
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 11)
@@ -1161,7 +1161,7 @@ Step11:
                             ElseIf RandmodY = "3" Then
                                 If ValueBlue.Count = 0 Then
                                     RandmodY = 1
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 10)
@@ -1222,7 +1222,7 @@ Step11:
                             If RandmodY = "1" Then
                                 If ValuePurple.Count = 0 Then
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 6)
@@ -1232,7 +1232,7 @@ Step11:
                             ElseIf RandmodY = "2" Then
                                 If ValueYellow.Count = 0 Then
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 8)
@@ -1242,7 +1242,7 @@ Step11:
                             ElseIf RandmodY = "3" Then
                                 If ValueBlue.Count = 0 Then
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 10)
@@ -1263,7 +1263,7 @@ Step11:
                             If RandmodR = "1" Then
                                 If ValuePurple.Count = 0 Then
                                     RandmodR = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         RedRnd = rnd.Next(1, 6)
@@ -1273,7 +1273,7 @@ Step11:
                             ElseIf RandmodR = "2" Then
                                 If ValueYellow.Count = 0 Then
                                     RandmodR = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         RedRnd = rnd.Next(1, 8)
@@ -1283,7 +1283,7 @@ Step11:
                             ElseIf RandmodR = "3" Then
                                 If ValueBlue.Count = 0 Then
                                     RandmodR = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         RedRnd = rnd.Next(1, 10)
@@ -1314,7 +1314,7 @@ Step11:
                                     If RandmodY = "1" Then
                                         If ValuePurple.Count = 0 Then
                                             RandmodY = 4
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 6)
@@ -1324,7 +1324,7 @@ Step11:
                                     ElseIf RandmodY = "2" Then
                                         If ValueYellow.Count = 0 Then
                                             RandmodY = 4
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 8)
@@ -1334,7 +1334,7 @@ Step11:
                                     ElseIf RandmodY = "3" Then
                                         If ValueRed.Count = 0 Then
                                             RandmodY = 4
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 11)
@@ -1353,7 +1353,7 @@ Step11:
                                     If RandmodR = "1" Then
                                         If ValuePurple.Count = 0 Then
                                             RandmodR = 4
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 6)
@@ -1363,7 +1363,7 @@ Step11:
                                     ElseIf RandmodR = "2" Then
                                         If ValueYellow.Count = 0 Then
                                             RandmodR = 4
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 8)
@@ -1373,7 +1373,7 @@ Step11:
                                     ElseIf RandmodR = "3" Then
                                         If ValueRed.Count = 0 Then
                                             RandmodR = 4
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 11)
@@ -1396,7 +1396,7 @@ Step11:
                                     If RandmodY = "1" Then
                                         If ValuePurple.Count = 0 Then
                                             RandmodY = 3
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 6)
@@ -1406,7 +1406,7 @@ Step11:
                                     ElseIf RandmodY = "2" Then
                                         If ValueYellow.Count = 0 Then
                                             RandmodY = 3
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 8)
@@ -1416,7 +1416,7 @@ Step11:
                                     ElseIf RandmodY = "3" Then
                                         If ValueBlue.Count = 0 Then
                                             RandmodY = 3
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 10)
@@ -1435,7 +1435,7 @@ Step11:
                                     If RandmodR = "1" Then
                                         If ValuePurple.Count = 0 Then
                                             RandmodR = 3
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 6)
@@ -1445,7 +1445,7 @@ Step11:
                                     ElseIf RandmodR = "2" Then
                                         If ValueYellow.Count = 0 Then
                                             RandmodR = 3
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 8)
@@ -1455,7 +1455,7 @@ Step11:
                                     ElseIf RandmodR = "3" Then
                                         If ValueBlue.Count = 0 Then
                                             RandmodR = 3
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 10)
@@ -1478,7 +1478,7 @@ Step11:
                                     If RandmodY = "1" Then
                                         If ValueYellow.Count = 0 Then
                                             RandmodY = 1
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 8)
@@ -1488,7 +1488,7 @@ Step11:
                                     ElseIf RandmodY = "2" Then
                                         If ValueRed.Count = 0 Then
                                             RandmodY = 1
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 11)
@@ -1498,7 +1498,7 @@ Step11:
                                     ElseIf RandmodY = "3" Then
                                         If ValueBlue.Count = 0 Then
                                             RandmodY = 1
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 PurpleRnd = rnd.Next(1, 10)
@@ -1517,7 +1517,7 @@ Step11:
                                     If RandmodR = "1" Then
                                         If ValueYellow.Count = 0 Then
                                             RandmodR = 1
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 8)
@@ -1527,7 +1527,7 @@ Step11:
                                     ElseIf RandmodR = "2" Then
                                         If ValueRed.Count = 0 Then
                                             RandmodR = 1
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 11)
@@ -1537,7 +1537,7 @@ Step11:
                                     ElseIf RandmodR = "3" Then
                                         If ValueBlue.Count = 0 Then
                                             RandmodR = 1
-                                            GoTo Step11
+                                            GoTo WeaponRules
                                         Else
                                             Do
                                                 RedRnd = rnd.Next(1, 10)
@@ -1583,7 +1583,7 @@ Step11:
                             If RandmodY = "1" Then
                                 If ValuePurple.Count = 0 Then
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 6)
@@ -1593,7 +1593,7 @@ Step11:
                             ElseIf RandmodY = "2" Then
                                 If ValueYellow.Count = 0 Then
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 8)
@@ -1603,7 +1603,7 @@ Step11:
                             ElseIf RandmodY = "3" Then
                                 If ValueBlue.Count = 0 Then
                                     RandmodY = 3
-                                    GoTo Step11
+                                    GoTo WeaponRules
                                 Else
                                     Do
                                         PurpleRnd = rnd.Next(1, 10)
@@ -1643,7 +1643,7 @@ Step11:
                                 If RandmodY = "1" Then
                                     If ValueYellow.Count = 0 Then
                                         RandmodY = 1
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 8)
@@ -1653,7 +1653,7 @@ Step11:
                                 ElseIf RandmodY = "2" Then
                                     If ValueRed.Count = 0 Then
                                         RandmodY = 1
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 11)
@@ -1663,7 +1663,7 @@ Step11:
                                 ElseIf RandmodY = "3" Then
                                     If ValueBlue.Count = 0 Then
                                         RandmodY = 1
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 10)
@@ -1694,7 +1694,7 @@ Step11:
                                 If RandmodR = "1" Then
                                     If ValueYellow.Count = 0 Then
                                         RandmodR = 1
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             RedRnd = rnd.Next(1, 8)
@@ -1704,7 +1704,7 @@ Step11:
                                 ElseIf RandmodR = "2" Then
                                     If ValueBlue.Count = 0 Then
                                         RandmodR = 1
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             RedRnd = rnd.Next(1, 10)
@@ -1730,7 +1730,7 @@ Step11:
                                 If RandmodY = "1" Then
                                     If ValuePurple.Count = 0 Then
                                         RandmodY = 2
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 6)
@@ -1740,7 +1740,7 @@ Step11:
                                 ElseIf RandmodY = "2" Then
                                     If ValueRed.Count = 0 Then
                                         RandmodY = 2
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 11)
@@ -1750,7 +1750,7 @@ Step11:
                                 ElseIf RandmodY = "3" Then
                                     If ValueBlue.Count = 0 Then
                                         RandmodY = 2
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 10)
@@ -1775,7 +1775,7 @@ Step11:
                                 If RandmodY = "1" Then
                                     If ValuePurple.Count = 0 Then
                                         RandmodY = 4
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 6)
@@ -1785,7 +1785,7 @@ Step11:
                                 ElseIf RandmodY = "2" Then
                                     If ValueYellow.Count = 0 Then
                                         RandmodY = 4
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 8)
@@ -1795,7 +1795,7 @@ Step11:
                                 ElseIf RandmodY = "3" Then
                                     If ValueRed.Count = 0 Then
                                         RandmodY = 4
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 11)
@@ -1825,7 +1825,7 @@ Step11:
                                 If RandmodR = "1" Then
                                     If ValuePurple.Count = 0 Then
                                         RandmodR = 3
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             RedRnd = rnd.Next(1, 6)
@@ -1835,7 +1835,7 @@ Step11:
                                 ElseIf RandmodR = "2" Then
                                     If ValueYellow.Count = 0 Then
                                         RandmodR = 3
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             RedRnd = rnd.Next(1, 8)
@@ -1861,7 +1861,7 @@ Step11:
                                 If RandmodY = "1" Then
                                     If ValuePurple.Count = 0 Then
                                         RandmodY = 2
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 6)
@@ -1871,7 +1871,7 @@ Step11:
                                 ElseIf RandmodY = "2" Then
                                     If ValueRed.Count = 0 Then
                                         RandmodY = 2
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 11)
@@ -1881,7 +1881,7 @@ Step11:
                                 ElseIf RandmodY = "3" Then
                                     If ValueBlue.Count = 0 Then
                                         RandmodY = 2
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 10)
@@ -1907,7 +1907,7 @@ Step11:
                                 If RandmodY = "1" Then
                                     If ValuePurple.Count = 0 Then
                                         RandmodY = 4
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 6)
@@ -1917,7 +1917,7 @@ Step11:
                                 ElseIf RandmodY = "2" Then
                                     If ValueYellow.Count = 0 Then
                                         RandmodY = 4
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 8)
@@ -1927,7 +1927,7 @@ Step11:
                                 ElseIf RandmodY = "3" Then
                                     If ValueRed.Count = 0 Then
                                         RandmodY = 4
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 11)
@@ -1953,7 +1953,7 @@ Step11:
                                 If RandmodY = "1" Then
                                     If ValuePurple.Count = 0 Then
                                         RandmodY = 3
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 6)
@@ -1963,7 +1963,7 @@ Step11:
                                 ElseIf RandmodY = "2" Then
                                     If ValueYellow.Count = 0 Then
                                         RandmodY = 3
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 8)
@@ -1973,7 +1973,7 @@ Step11:
                                 ElseIf RandmodY = "3" Then
                                     If ValueBlue.Count = 0 Then
                                         RandmodY = 3
-                                        GoTo Step11
+                                        GoTo WeaponRules
                                     Else
                                         Do
                                             PurpleRnd = rnd.Next(1, 10)
