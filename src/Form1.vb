@@ -30,9 +30,9 @@ Public Class Form1
         Dim rnd As New Random() 'Random sequence randomizer THING, IMPORTANT
         Dim ChallengeRnd As Integer
         Dim SectionRnd As Integer
-        Dim PurpleRnd As Integer
-        Dim YellowRnd As Integer
-        Dim RedRnd As Integer
+        Dim Mod2Rnd As Integer
+        Dim Mod1Rnd As Integer
+        Dim Mod3Rnd As Integer
         Dim BlueRnd As Integer
         Dim GreenRnd As Integer
         Dim PrimRnd As Integer
@@ -40,9 +40,9 @@ Public Class Form1
         Dim NadeRnd As Integer
         Dim TypeRnd As Integer
         Dim ModRefresh As Integer
-        Dim RandmodP As Integer
-        Dim RandmodY As Integer
-        Dim RandmodR As Integer
+        Dim Mod1Category As Integer
+        Dim Mod2Category As Integer
+        Dim Mod3Category As Integer
         Dim WeapAssCheck As Integer
         Dim WeapLMGCheck As Integer
         Dim WeapRifleCheck As Integer
@@ -83,13 +83,13 @@ Public Class Form1
             ' yellow, 3 red, 4 blue, 5 left empty. Next's upper bound is exclusive, so Next(1, 6)
             ' gives 1 to 5 and adds the empty code only when EmptyMods is 1, while Next(1, 5)
             ' gives 1 to 4.
-            RandmodP = rnd.Next(1, 6)
-            RandmodY = rnd.Next(1, 6)
-            RandmodR = rnd.Next(1, 6)
+            Mod1Category = rnd.Next(1, 6)
+            Mod2Category = rnd.Next(1, 6)
+            Mod3Category = rnd.Next(1, 6)
         Else
-            RandmodP = rnd.Next(1, 5)
-            RandmodY = rnd.Next(1, 5)
-            RandmodR = rnd.Next(1, 5)
+            Mod1Category = rnd.Next(1, 5)
+            Mod2Category = rnd.Next(1, 5)
+            Mod3Category = rnd.Next(1, 5)
         End If
 
         My.Settings.Reload()
@@ -111,58 +111,58 @@ Public Class Form1
         ' get one. Example: purple and blue switched off leaves 2, so slot 3 is cleared and slot 2
         ' is redrawn until it differs from slot 1.
         If ModAmount = 0 Then
-            RandmodP = 0
-            RandmodY = 0
-            RandmodR = 0
+            Mod1Category = 0
+            Mod2Category = 0
+            Mod3Category = 0
         ElseIf ModAmount = 1 Then
-            RandmodY = 0
-            RandmodR = 0
+            Mod2Category = 0
+            Mod3Category = 0
         ElseIf ModAmount = 2 Then
-            If RandmodY = RandmodP Then
+            If Mod2Category = Mod1Category Then
                 If ModNumAllowed = 1 Then
                     ' Two slots rolled as empty (code 5) may match. An equal pair is therefore
                     ' redrawn only when it is not the empty code.
-                    If RandmodY <> 5 Then
+                    If Mod2Category <> 5 Then
                         Do
-                            RandmodY = rnd.Next(1, 6)
-                        Loop While RandmodY = RandmodP Or RandmodY = 5
+                            Mod2Category = rnd.Next(1, 6)
+                        Loop While Mod2Category = Mod1Category Or Mod2Category = 5
                     End If
                 Else
                     Do
-                        RandmodY = rnd.Next(1, 5)
-                    Loop While RandmodY = RandmodP
+                        Mod2Category = rnd.Next(1, 5)
+                    Loop While Mod2Category = Mod1Category
                 End If
             End If
-            RandmodR = 0
+            Mod3Category = 0
         Else
             ' With three or four usable categories all three slots are kept apart. Unlike the
             ' two-category branch, these redraws may land on the empty code 5.
-            If RandmodY = RandmodP Then
+            If Mod2Category = Mod1Category Then
                 If ModNumAllowed = 1 Then
-                    If RandmodY <> 5 Then
+                    If Mod2Category <> 5 Then
                         Do
-                            RandmodY = rnd.Next(1, 6)
-                        Loop While RandmodY = RandmodP
+                            Mod2Category = rnd.Next(1, 6)
+                        Loop While Mod2Category = Mod1Category
                     End If
                 Else
                     Do
-                        RandmodY = rnd.Next(1, 5)
-                    Loop While RandmodY = RandmodP
+                        Mod2Category = rnd.Next(1, 5)
+                    Loop While Mod2Category = Mod1Category
                 End If
             End If
             ' Slot 3 is checked against both other slots only after slot 2 is settled. All three
             ' then end distinct, apart from repeated empty codes.
-            If RandmodR = RandmodY Or RandmodR = RandmodP Then
+            If Mod3Category = Mod2Category Or Mod3Category = Mod1Category Then
                 If ModNumAllowed = 1 Then
-                    If RandmodR <> 5 Then
+                    If Mod3Category <> 5 Then
                         Do
-                            RandmodR = rnd.Next(1, 6)
-                        Loop While RandmodR = RandmodY Or RandmodR = RandmodP
+                            Mod3Category = rnd.Next(1, 6)
+                        Loop While Mod3Category = Mod2Category Or Mod3Category = Mod1Category
                     End If
                 Else
                     Do
-                        RandmodR = rnd.Next(1, 5)
-                    Loop While RandmodR = RandmodY Or RandmodR = RandmodP
+                        Mod3Category = rnd.Next(1, 5)
+                    Loop While Mod3Category = Mod2Category Or Mod3Category = Mod1Category
                 End If
             End If
         End If
@@ -171,13 +171,13 @@ Public Class Form1
         ' slot keeps None. These lines run after the distinctness checks, so turning one slot off
         ' never changes the categories of the others.
         If StatMod1 = False Then
-            RandmodP = "0"
+            Mod1Category = "0"
         End If
         If StatMod2 = False Then
-            RandmodY = "0"
+            Mod2Category = "0"
         End If
         If StatMod3 = False Then
-            RandmodR = "0"
+            Mod3Category = "0"
         End If
 
 
@@ -225,7 +225,7 @@ SelectModsAgain:
         My.Settings.Reload()
         ' The quoted case values are compared to the Integer after implicit conversion, so "1" to
         ' "5" act as the numbers 1 to 5.
-        Select Case RandmodP
+        Select Case Mod1Category
             Case "1"
                 ' A category with no enabled items cannot fill the slot. The slot gets a new
                 ' category from 1 to 4 that differs from its old one and from the other two slots.
@@ -234,59 +234,59 @@ SelectModsAgain:
                 If ValuePurple.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodP = rnd.Next(1, 5)
-                    Loop Until RandmodP <> "1" And RandmodP <> RandmodY And RandmodP <> RandmodR
+                        Mod1Category = rnd.Next(1, 5)
+                    Loop Until Mod1Category <> "1" And Mod1Category <> Mod2Category And Mod1Category <> Mod3Category
                     GoTo SelectModsAgain
                 Else
                     ' Rejection draw: it repeats until the number is an enabled item, and the
                     ' Count check above is what lets the loop end. With one of five purple items
                     ' enabled it takes five draws on average.
                     Do
-                        YellowRnd = rnd.Next(1, 6)
-                    Loop While ValuePurple.Contains(YellowRnd) = False
+                        Mod1Rnd = rnd.Next(1, 6)
+                    Loop While ValuePurple.Contains(Mod1Rnd) = False
                 End If
-                ' YellowRnd holds slot 1's item number whatever the category. PurpleRnd does the
-                ' same for slot 2 and RedRnd for slot 3. Hard mode reads these values later.
-                picMod1.Image = My.Resources.ResourceManager.GetObject("purple_" + YellowRnd.ToString)
+                ' Mod1Rnd holds slot 1's item number whatever the category. Mod2Rnd does the
+                ' same for slot 2 and Mod3Rnd for slot 3. Hard mode reads these values later.
+                picMod1.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod1Rnd.ToString)
             Case "2"
                 If ValueYellow.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodP = rnd.Next(1, 5)
-                    Loop Until RandmodP <> "2" And RandmodP <> RandmodY And RandmodP <> RandmodR
+                        Mod1Category = rnd.Next(1, 5)
+                    Loop Until Mod1Category <> "2" And Mod1Category <> Mod2Category And Mod1Category <> Mod3Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        YellowRnd = rnd.Next(1, 8)
-                    Loop While ValueYellow.Contains(YellowRnd) = False
+                        Mod1Rnd = rnd.Next(1, 8)
+                    Loop While ValueYellow.Contains(Mod1Rnd) = False
                 End If
-                picMod1.Image = My.Resources.ResourceManager.GetObject("yellow_" + YellowRnd.ToString)
+                picMod1.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod1Rnd.ToString)
             Case "3"
                 If ValueRed.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodP = rnd.Next(1, 5)
-                    Loop Until RandmodP <> "3" And RandmodP <> RandmodY And RandmodP <> RandmodR
+                        Mod1Category = rnd.Next(1, 5)
+                    Loop Until Mod1Category <> "3" And Mod1Category <> Mod2Category And Mod1Category <> Mod3Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        YellowRnd = rnd.Next(1, 11)
-                    Loop While ValueRed.Contains(YellowRnd) = False
+                        Mod1Rnd = rnd.Next(1, 11)
+                    Loop While ValueRed.Contains(Mod1Rnd) = False
                 End If
-                picMod1.Image = My.Resources.ResourceManager.GetObject("red_" + YellowRnd.ToString)
+                picMod1.Image = My.Resources.ResourceManager.GetObject("red_" + Mod1Rnd.ToString)
             Case "4"
                 If ValueBlue.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodP = rnd.Next(1, 5)
-                    Loop Until RandmodP <> "4" And RandmodP <> RandmodY And RandmodP <> RandmodR
+                        Mod1Category = rnd.Next(1, 5)
+                    Loop Until Mod1Category <> "4" And Mod1Category <> Mod2Category And Mod1Category <> Mod3Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        YellowRnd = rnd.Next(1, 10)
-                    Loop While ValueBlue.Contains(YellowRnd) = False
+                        Mod1Rnd = rnd.Next(1, 10)
+                    Loop While ValueBlue.Contains(Mod1Rnd) = False
                 End If
-                picMod1.Image = My.Resources.ResourceManager.GetObject("blue_" + YellowRnd.ToString)
+                picMod1.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod1Rnd.ToString)
             Case "5"
                 ' Empty marks a slot rolled as empty on purpose, and None marks a slot not in
                 ' play. The click handlers below use the same convention.
@@ -294,127 +294,127 @@ SelectModsAgain:
         End Select
 
         My.Settings.Reload()
-        Select Case RandmodY
+        Select Case Mod2Category
             ' Slot 2 follows the same pattern as slot 1. Any category change here also jumps back
             ' and redraws slot 1's item.
             Case "1"
                 If ValuePurple.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodY = rnd.Next(1, 5)
-                    Loop Until RandmodY <> "1" And RandmodY <> RandmodP And RandmodY <> RandmodR
+                        Mod2Category = rnd.Next(1, 5)
+                    Loop Until Mod2Category <> "1" And Mod2Category <> Mod1Category And Mod2Category <> Mod3Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        PurpleRnd = rnd.Next(1, 6)
-                    Loop While ValuePurple.Contains(PurpleRnd) = False
+                        Mod2Rnd = rnd.Next(1, 6)
+                    Loop While ValuePurple.Contains(Mod2Rnd) = False
                 End If
 
-                picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
             Case "2"
                 If ValueYellow.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodY = rnd.Next(1, 5)
-                    Loop Until RandmodY <> "2" And RandmodY <> RandmodP And RandmodY <> RandmodR
+                        Mod2Category = rnd.Next(1, 5)
+                    Loop Until Mod2Category <> "2" And Mod2Category <> Mod1Category And Mod2Category <> Mod3Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        PurpleRnd = rnd.Next(1, 8)
-                    Loop While ValueYellow.Contains(PurpleRnd) = False
+                        Mod2Rnd = rnd.Next(1, 8)
+                    Loop While ValueYellow.Contains(Mod2Rnd) = False
                 End If
 
-                picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
             Case "3"
                 If ValueRed.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodY = rnd.Next(1, 5)
-                    Loop Until RandmodY <> "3" And RandmodY <> RandmodP And RandmodY <> RandmodR
+                        Mod2Category = rnd.Next(1, 5)
+                    Loop Until Mod2Category <> "3" And Mod2Category <> Mod1Category And Mod2Category <> Mod3Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        PurpleRnd = rnd.Next(1, 11)
-                    Loop While ValueRed.Contains(PurpleRnd) = False
+                        Mod2Rnd = rnd.Next(1, 11)
+                    Loop While ValueRed.Contains(Mod2Rnd) = False
                 End If
 
-                picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
             Case "4"
                 If ValueBlue.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodY = rnd.Next(1, 5)
-                    Loop Until RandmodY <> "4" And RandmodY <> RandmodP And RandmodY <> RandmodR
+                        Mod2Category = rnd.Next(1, 5)
+                    Loop Until Mod2Category <> "4" And Mod2Category <> Mod1Category And Mod2Category <> Mod3Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        PurpleRnd = rnd.Next(1, 10)
-                    Loop While ValueBlue.Contains(PurpleRnd) = False
+                        Mod2Rnd = rnd.Next(1, 10)
+                    Loop While ValueBlue.Contains(Mod2Rnd) = False
                 End If
 
-                picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
             Case "5"
                 picMod2.Image = My.Resources.Empty
         End Select
 
         My.Settings.Reload()
-        Select Case RandmodR
+        Select Case Mod3Category
             ' Slot 3 follows the same pattern, with each new code kept apart from slots 1 and 2.
             Case "1"
                 If ValuePurple.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodR = rnd.Next(1, 5)
-                    Loop Until RandmodR <> "1" And RandmodR <> RandmodP And RandmodR <> RandmodY
+                        Mod3Category = rnd.Next(1, 5)
+                    Loop Until Mod3Category <> "1" And Mod3Category <> Mod1Category And Mod3Category <> Mod2Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        RedRnd = rnd.Next(1, 6)
-                    Loop While ValuePurple.Contains(RedRnd) = False
+                        Mod3Rnd = rnd.Next(1, 6)
+                    Loop While ValuePurple.Contains(Mod3Rnd) = False
                 End If
-                picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + RedRnd.ToString)
+                picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod3Rnd.ToString)
 
             Case "2"
                 If ValueYellow.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodR = rnd.Next(1, 5)
-                    Loop Until RandmodR <> "2" And RandmodR <> RandmodP And RandmodR <> RandmodY
+                        Mod3Category = rnd.Next(1, 5)
+                    Loop Until Mod3Category <> "2" And Mod3Category <> Mod1Category And Mod3Category <> Mod2Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        RedRnd = rnd.Next(1, 8)
-                    Loop While ValueYellow.Contains(RedRnd) = False
+                        Mod3Rnd = rnd.Next(1, 8)
+                    Loop While ValueYellow.Contains(Mod3Rnd) = False
                 End If
-                picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
 
             Case "3"
                 If ValueRed.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodR = rnd.Next(1, 5)
-                    Loop Until RandmodR <> "3" And RandmodR <> RandmodP And RandmodR <> RandmodY
+                        Mod3Category = rnd.Next(1, 5)
+                    Loop Until Mod3Category <> "3" And Mod3Category <> Mod1Category And Mod3Category <> Mod2Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        RedRnd = rnd.Next(1, 11)
-                    Loop While ValueRed.Contains(RedRnd) = False
+                        Mod3Rnd = rnd.Next(1, 11)
+                    Loop While ValueRed.Contains(Mod3Rnd) = False
                 End If
 
-                picMod3.Image = My.Resources.ResourceManager.GetObject("red_" + RedRnd.ToString)
+                picMod3.Image = My.Resources.ResourceManager.GetObject("red_" + Mod3Rnd.ToString)
             Case "4"
                 If ValueBlue.Count = 0 Then
                     'Reset value (No mods if empty)
                     Do
-                        RandmodR = rnd.Next(1, 5)
-                    Loop Until RandmodR <> "4" And RandmodR <> RandmodP And RandmodR <> RandmodY
+                        Mod3Category = rnd.Next(1, 5)
+                    Loop Until Mod3Category <> "4" And Mod3Category <> Mod1Category And Mod3Category <> Mod2Category
                     GoTo SelectModsAgain
                 Else
                     Do
-                        RedRnd = rnd.Next(1, 10)
-                    Loop While ValueBlue.Contains(RedRnd) = False
+                        Mod3Rnd = rnd.Next(1, 10)
+                    Loop While ValueBlue.Contains(Mod3Rnd) = False
                 End If
-                picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + RedRnd.ToString)
+                picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod3Rnd.ToString)
             Case "5"
                 picMod3.Image = My.Resources.Empty
             ' Only slot 3 has a Case Else. Slots 1 and 2 rely on the reset to None made before the
@@ -834,7 +834,7 @@ SelectModsAgain:
                 Case "1"
                     ' The ElseIf chain below changes only the first yellow slot, in the order 1,
                     ' 2, 3.
-                    If RandmodP = "2" Or RandmodY = "2" Or RandmodR = "2" Then
+                    If Mod1Category = "2" Or Mod2Category = "2" Or Mod3Category = "2" Then
                         ' There is a 1 in 4 chance of a redraw among yellow 5 to 7, a 1 in 4
                         ' chance of forcing yellow_1, and otherwise the roll stays.
                         ModRefresh = rnd.Next(1, 5)
@@ -842,35 +842,35 @@ SelectModsAgain:
                         ' loops below end.
                         If ModRefresh = "1" And (ValueYellow.Contains(5) Or ValueYellow.Contains(6) Or ValueYellow.Contains(7)) Then
 
-                            If RandmodP = "2" Then
+                            If Mod1Category = "2" Then
                                 Do
                                     ' Next(5, 8) gives 5 to 7.
-                                    YellowRnd = rnd.Next(5, 8)
-                                Loop While ValueYellow.Contains(YellowRnd) = False
-                                picMod1.Image = My.Resources.ResourceManager.GetObject("yellow_" + YellowRnd.ToString)
+                                    Mod1Rnd = rnd.Next(5, 8)
+                                Loop While ValueYellow.Contains(Mod1Rnd) = False
+                                picMod1.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod1Rnd.ToString)
 
-                            ElseIf RandmodY = "2" Then
+                            ElseIf Mod2Category = "2" Then
                                 Do
-                                    PurpleRnd = rnd.Next(5, 8)
-                                Loop While ValueYellow.Contains(PurpleRnd) = False
-                                picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                    Mod2Rnd = rnd.Next(5, 8)
+                                Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
 
-                            ElseIf RandmodR = "2" Then
+                            ElseIf Mod3Category = "2" Then
                                 Do
-                                    RedRnd = rnd.Next(5, 8)
-                                Loop While ValueYellow.Contains(RedRnd) = False
-                                picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                    Mod3Rnd = rnd.Next(5, 8)
+                                Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                             End If
                         ElseIf ModRefresh = "2" Then
                             'NOW THIS IS SPARTAAA
                             If ValueYellow.Contains("1") Then
                                 ' The forced yellow_1 is shown only when yellow 1 is enabled,
                                 ' again on the first yellow slot only.
-                                If RandmodP = "2" Then
+                                If Mod1Category = "2" Then
                                     picMod1.Image = My.Resources.yellow_1
-                                ElseIf RandmodY = "2" Then
+                                ElseIf Mod2Category = "2" Then
                                     picMod2.Image = My.Resources.yellow_1
-                                ElseIf RandmodR = "2" Then
+                                ElseIf Mod3Category = "2" Then
                                     picMod3.Image = My.Resources.yellow_1
                                 End If
                             End If
@@ -879,62 +879,62 @@ SelectModsAgain:
 
                     ' Only slots 2 and 3 are looked at for this blue change. The 50% comes from
                     ' Next(1, 3) giving 1 or 2.
-                    If PrimRnd = "2" And (RandmodY = "4" Or RandmodR = "4") Then
+                    If PrimRnd = "2" And (Mod2Category = "4" Or Mod3Category = "4") Then
                         ModRefresh = rnd.Next(1, 3) '50% chance to be reversed
                         ' One of blue 7 to 9 must be enabled for the loops below to end. Next(7,
                         ' 10) gives 7 to 9.
                         If ModRefresh = "1" And (ValueBlue.Contains(7) Or ValueBlue.Contains(8) Or ValueBlue.Contains(9)) Then
 
-                            If RandmodY = "4" Then
+                            If Mod2Category = "4" Then
                                 Do
-                                    PurpleRnd = rnd.Next(7, 10)
-                                Loop While ValueBlue.Contains(PurpleRnd) = False
-                                picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                    Mod2Rnd = rnd.Next(7, 10)
+                                Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
 
-                            ElseIf RandmodR = "4" Then
+                            ElseIf Mod3Category = "4" Then
                                 Do
-                                    RedRnd = rnd.Next(7, 10)
-                                Loop While ValueBlue.Contains(RedRnd) = False
-                                picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + RedRnd.ToString)
+                                    Mod3Rnd = rnd.Next(7, 10)
+                                Loop While ValueBlue.Contains(Mod3Rnd) = False
+                                picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod3Rnd.ToString)
                             End If
                         End If
                     End If
 
 
                 Case "4"
-                    If RandmodP = "2" Or RandmodY = "2" Or RandmodR = "2" Then
+                    If Mod1Category = "2" Or Mod2Category = "2" Or Mod3Category = "2" Then
                         ' Three outcomes, each 1 in 3: a redraw among yellow 2 to 4, forcing
                         ' yellow_1, or keeping the roll.
                         ModRefresh = rnd.Next(1, 4)
                         ' The Contains checks guarantee the 2 to 4 redraw loops can end.
                         If ModRefresh = "1" And (ValueYellow.Contains(2) Or ValueYellow.Contains(3) Or ValueYellow.Contains(4)) Then
 
-                            If RandmodP = "2" Then
+                            If Mod1Category = "2" Then
                                 Do
-                                    YellowRnd = rnd.Next(2, 5)
-                                Loop While ValueYellow.Contains(YellowRnd) = False
-                                picMod1.Image = My.Resources.ResourceManager.GetObject("yellow_" + YellowRnd.ToString)
+                                    Mod1Rnd = rnd.Next(2, 5)
+                                Loop While ValueYellow.Contains(Mod1Rnd) = False
+                                picMod1.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod1Rnd.ToString)
 
-                            ElseIf RandmodY = "2" Then
+                            ElseIf Mod2Category = "2" Then
                                 Do
-                                    PurpleRnd = rnd.Next(2, 5)
-                                Loop While ValueYellow.Contains(PurpleRnd) = False
-                                picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                    Mod2Rnd = rnd.Next(2, 5)
+                                Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
 
-                            ElseIf RandmodR = "2" Then
+                            ElseIf Mod3Category = "2" Then
                                 Do
-                                    RedRnd = rnd.Next(2, 5)
-                                Loop While ValueYellow.Contains(RedRnd) = False
-                                picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                    Mod3Rnd = rnd.Next(2, 5)
+                                Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                             End If
                         ElseIf ModRefresh = "2" Then
                             'SHORTENED OVERLOAD
                             If ValueYellow.Contains("1") Then
-                                If RandmodP = "2" Then
+                                If Mod1Category = "2" Then
                                     picMod1.Image = My.Resources.yellow_1
-                                ElseIf RandmodY = "2" Then
+                                ElseIf Mod2Category = "2" Then
                                     picMod2.Image = My.Resources.yellow_1
-                                ElseIf RandmodR = "2" Then
+                                ElseIf Mod3Category = "2" Then
                                     picMod3.Image = My.Resources.yellow_1
                                 End If
                             End If
@@ -943,39 +943,39 @@ SelectModsAgain:
 
                 Case "5"
                     If TypeRnd = "5" Then
-                        If PrimRnd = "1" And (RandmodY = "4" Or RandmodR = "4") Then
+                        If PrimRnd = "1" And (Mod2Category = "4" Or Mod3Category = "4") Then
                             ModRefresh = rnd.Next(1, 3)
                             If ModRefresh = "1" And (ValueBlue.Contains(7) Or ValueBlue.Contains(8) Or ValueBlue.Contains(9)) Then
 
-                                If RandmodY = "4" Then
+                                If Mod2Category = "4" Then
                                     Do
-                                        PurpleRnd = rnd.Next(7, 10)
-                                    Loop While ValueBlue.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(7, 10)
+                                    Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
 
-                                ElseIf RandmodR = "4" Then
+                                ElseIf Mod3Category = "4" Then
                                     Do
-                                        RedRnd = rnd.Next(7, 10)
-                                    Loop While ValueBlue.Contains(RedRnd) = False
-                                    picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + RedRnd.ToString)
+                                        Mod3Rnd = rnd.Next(7, 10)
+                                    Loop While ValueBlue.Contains(Mod3Rnd) = False
+                                    picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod3Rnd.ToString)
                                 End If
                             End If
                         End If
                     End If
                 Case "6"
-                    If RandmodP = "2" Or RandmodY = "2" Or RandmodR = "2" Then
+                    If Mod1Category = "2" Or Mod2Category = "2" Or Mod3Category = "2" Then
                         ' Each slot's item variable counts only together with that slot's yellow
                         ' code, because And needs both parts. Items 1 to 4 are replaced by a draw
                         ' from 5 to 7, and only the first matching slot changes.
-                        If (YellowRnd = "1" Or YellowRnd = "2" Or YellowRnd = "3" Or YellowRnd = "4") And RandmodP = "2" Then
-                            YellowRnd = rnd.Next(5, 8)
-                            picMod1.Image = My.Resources.ResourceManager.GetObject("yellow_" + YellowRnd.ToString)
-                        ElseIf (PurpleRnd = "1" Or PurpleRnd = "2" Or PurpleRnd = "3" Or PurpleRnd = "4") And RandmodY = "2" Then
-                            PurpleRnd = rnd.Next(5, 8)
-                            picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
-                        ElseIf (RedRnd = "1" Or RedRnd = "2" Or RedRnd = "3" Or RedRnd = "4") And RandmodR = "2" Then
-                            RedRnd = rnd.Next(5, 8)
-                            picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                        If (Mod1Rnd = "1" Or Mod1Rnd = "2" Or Mod1Rnd = "3" Or Mod1Rnd = "4") And Mod1Category = "2" Then
+                            Mod1Rnd = rnd.Next(5, 8)
+                            picMod1.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod1Rnd.ToString)
+                        ElseIf (Mod2Rnd = "1" Or Mod2Rnd = "2" Or Mod2Rnd = "3" Or Mod2Rnd = "4") And Mod2Category = "2" Then
+                            Mod2Rnd = rnd.Next(5, 8)
+                            picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
+                        ElseIf (Mod3Rnd = "1" Or Mod3Rnd = "2" Or Mod3Rnd = "3" Or Mod3Rnd = "4") And Mod3Category = "2" Then
+                            Mod3Rnd = rnd.Next(5, 8)
+                            picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                         End If
                     End If
             End Select
@@ -984,14 +984,14 @@ SelectModsAgain:
             ' This applies to every weapon type after the type rules, with chance 1 in 3 from
             ' Next(1, 4). It can replace the redraws made just above, and again only the first
             ' yellow slot changes.
-            If RandmodP = "2" Or RandmodY = "2" Or RandmodR = "2" Then
+            If Mod1Category = "2" Or Mod2Category = "2" Or Mod3Category = "2" Then
                 ModRefresh = rnd.Next(1, 4)
                 If ModRefresh = "1" Then
-                    If RandmodP = "2" Then
+                    If Mod1Category = "2" Then
                         picMod1.Image = My.Resources.yellow_1
-                    ElseIf RandmodY = "2" Then
+                    ElseIf Mod2Category = "2" Then
                         picMod2.Image = My.Resources.yellow_1
-                    ElseIf RandmodR = "2" Then
+                    ElseIf Mod3Category = "2" Then
                         picMod3.Image = My.Resources.yellow_1
                     End If
                 End If
@@ -1019,8 +1019,8 @@ WeaponRules:
 
         ' Weapon-specific mod rules run last, so their fixed attachments win over everything
         ' rolled before. Inside a rule the slot codes are remapped to the categories still allowed
-        ' for that weapon. Once a rule has run, RandmodY and RandmodR no longer follow the 1 to 4
-        ' category codes used above.
+        ' for that weapon. Once a rule has run, Mod2Category and Mod3Category no longer follow the
+        ' 1 to 4 category codes used above.
         Select Case TypeRnd
             Case "0"
                 ' Reached when the weapon slot is off or every type is excluded. For an off weapon
@@ -1030,7 +1030,7 @@ WeaponRules:
                 ' This weapon's slot 1 is fixed to extendedBarrel, so red may not appear in slots
                 ' 2 or 3. Both are redrawn from purple, yellow and blue.
                 If PrimRnd = "2" Then
-                    If RandmodY = "3" Or RandmodR = "3" Then
+                    If Mod2Category = "3" Or Mod3Category = "3" Then
                         ' Item numbers are at least 1, so a nonzero Sum means red has enabled
                         ' items, and red is taken off the count of usable categories. Example:
                         ' purple, red and blue enabled gives 3, reduced to 2, so slots 2 and 3 can
@@ -1040,40 +1040,40 @@ WeaponRules:
                             picMod2.Image = My.Resources.Empty
                         Else
                             ' Codes here are 1 purple, 2 yellow, 3 blue.
-                            RandmodY = rnd.Next(1, 4)
-                            If RandmodY = "1" Then
+                            Mod2Category = rnd.Next(1, 4)
+                            If Mod2Category = "1" Then
                                 If ValuePurple.Count = 0 Then
                                     ' Resetting the code to 3 keeps the test above true, so after
                                     ' the jump to WeaponRules this slot is redrawn. The jump also
                                     ' re-runs the slot 3 redraw, because both sit inside the same
                                     ' block.
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 6)
-                                    Loop While ValuePurple.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 6)
+                                    Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                 End If
-                            ElseIf RandmodY = "2" Then
+                            ElseIf Mod2Category = "2" Then
                                 If ValueYellow.Count = 0 Then
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 8)
-                                    Loop While ValueYellow.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 8)
+                                    Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                 End If
-                            ElseIf RandmodY = "3" Then
+                            ElseIf Mod2Category = "3" Then
                                 If ValueBlue.Count = 0 Then
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 10)
-                                    Loop While ValueBlue.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 10)
+                                    Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                 End If
                             End If
                         End If
@@ -1086,37 +1086,37 @@ WeaponRules:
                             ' Keeps slot 3 in a different category from slot 2. The loop ends
                             ' because three codes exist.
                             Do
-                                RandmodR = rnd.Next(1, 4)
-                            Loop While RandmodR = RandmodY
-                            If RandmodR = "1" Then
+                                Mod3Category = rnd.Next(1, 4)
+                            Loop While Mod3Category = Mod2Category
+                            If Mod3Category = "1" Then
                                 If ValuePurple.Count = 0 Then
-                                    RandmodR = 3
+                                    Mod3Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        RedRnd = rnd.Next(1, 6)
-                                    Loop While ValuePurple.Contains(RedRnd) = False
-                                    picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + RedRnd.ToString)
+                                        Mod3Rnd = rnd.Next(1, 6)
+                                    Loop While ValuePurple.Contains(Mod3Rnd) = False
+                                    picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod3Rnd.ToString)
                                 End If
-                            ElseIf RandmodR = "2" Then
+                            ElseIf Mod3Category = "2" Then
                                 If ValueYellow.Count = 0 Then
-                                    RandmodR = 3
+                                    Mod3Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        RedRnd = rnd.Next(1, 8)
-                                    Loop While ValueYellow.Contains(RedRnd) = False
-                                    picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                        Mod3Rnd = rnd.Next(1, 8)
+                                    Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                    picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                                 End If
-                            ElseIf RandmodR = "3" Then
+                            ElseIf Mod3Category = "3" Then
                                 If ValueBlue.Count = 0 Then
-                                    RandmodR = 3
+                                    Mod3Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        RedRnd = rnd.Next(1, 10)
-                                    Loop While ValueBlue.Contains(RedRnd) = False
-                                    picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + RedRnd.ToString)
+                                        Mod3Rnd = rnd.Next(1, 10)
+                                    Loop While ValueBlue.Contains(Mod3Rnd) = False
+                                    picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod3Rnd.ToString)
                                 End If
                             End If
                         End If
@@ -1126,47 +1126,47 @@ WeaponRules:
                 ElseIf PrimRnd = "9" Then 'OVERRIDE 1
                     ' Slot 1 is replaced by silencerp below, so a non-purple pick there first
                     ' moves into slot 2. This copy must stay before that assignment.
-                    If RandmodP = "2" Or RandmodP = "3" Or RandmodP = "4" Then
+                    If Mod1Category = "2" Or Mod1Category = "3" Or Mod1Category = "4" Then
                         picMod2.Image = picMod1.Image
                     End If
                     ' Purple in slot 2 would clash with the fixed slot 1, so it is redrawn with
                     ' codes 1 yellow, 2 red, 3 blue.
-                    If RandmodY = "1" Then
+                    If Mod2Category = "1" Then
                         If sectiontrue < 1 Then
                             picMod2.Image = My.Resources.Empty
                         Else
-                            RandmodY = rnd.Next(1, 4)
-                            If RandmodY = "1" Then
+                            Mod2Category = rnd.Next(1, 4)
+                            If Mod2Category = "1" Then
                                 If ValueYellow.Count = 0 Then
                                     ' Setting 1 keeps the test at the top of this block true, so
                                     ' the jump redraws the slot.
-                                    RandmodY = 1
+                                    Mod2Category = 1
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 8)
-                                    Loop While ValueYellow.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 8)
+                                    Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                 End If
-                            ElseIf RandmodY = "2" Then
+                            ElseIf Mod2Category = "2" Then
                                 If ValueRed.Count = 0 Then
-                                    RandmodY = 1
+                                    Mod2Category = 1
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 11)
-                                    Loop While ValueRed.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 11)
+                                    Loop While ValueRed.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
                                 End If
-                            ElseIf RandmodY = "3" Then
+                            ElseIf Mod2Category = "3" Then
                                 If ValueBlue.Count = 0 Then
-                                    RandmodY = 1
+                                    Mod2Category = 1
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 10)
-                                    Loop While ValueBlue.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 10)
+                                    Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                 End If
                             End If
                         End If
@@ -1213,41 +1213,41 @@ WeaponRules:
                 If PrimRnd = "1" Then
                     ' Same rule as assault rifle 2: red is barred from slots 2 and 3 because slot
                     ' 1 becomes shortenedBarrel.
-                    If RandmodY = "3" Or RandmodR = "3" Then
+                    If Mod2Category = "3" Or Mod3Category = "3" Then
                         If ValueRed.Sum <> 0 Then sectiontrue = sectiontrue - 1
                         If sectiontrue < 1 Then
                             picMod2.Image = My.Resources.Empty
                         Else
-                            RandmodY = rnd.Next(1, 4)
-                            If RandmodY = "1" Then
+                            Mod2Category = rnd.Next(1, 4)
+                            If Mod2Category = "1" Then
                                 If ValuePurple.Count = 0 Then
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 6)
-                                    Loop While ValuePurple.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 6)
+                                    Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                 End If
-                            ElseIf RandmodY = "2" Then
+                            ElseIf Mod2Category = "2" Then
                                 If ValueYellow.Count = 0 Then
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 8)
-                                    Loop While ValueYellow.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 8)
+                                    Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                 End If
-                            ElseIf RandmodY = "3" Then
+                            ElseIf Mod2Category = "3" Then
                                 If ValueBlue.Count = 0 Then
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 10)
-                                    Loop While ValueBlue.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 10)
+                                    Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                 End If
                             End If
                         End If
@@ -1258,37 +1258,37 @@ WeaponRules:
                             picMod3.Image = My.Resources.Empty
                         Else
                             Do
-                                RandmodR = rnd.Next(1, 4)
-                            Loop While RandmodR = RandmodY
-                            If RandmodR = "1" Then
+                                Mod3Category = rnd.Next(1, 4)
+                            Loop While Mod3Category = Mod2Category
+                            If Mod3Category = "1" Then
                                 If ValuePurple.Count = 0 Then
-                                    RandmodR = 3
+                                    Mod3Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        RedRnd = rnd.Next(1, 6)
-                                    Loop While ValuePurple.Contains(RedRnd) = False
-                                    picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + RedRnd.ToString)
+                                        Mod3Rnd = rnd.Next(1, 6)
+                                    Loop While ValuePurple.Contains(Mod3Rnd) = False
+                                    picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod3Rnd.ToString)
                                 End If
-                            ElseIf RandmodR = "2" Then
+                            ElseIf Mod3Category = "2" Then
                                 If ValueYellow.Count = 0 Then
-                                    RandmodR = 3
+                                    Mod3Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        RedRnd = rnd.Next(1, 8)
-                                    Loop While ValueYellow.Contains(RedRnd) = False
-                                    picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                        Mod3Rnd = rnd.Next(1, 8)
+                                    Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                    picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                                 End If
-                            ElseIf RandmodR = "3" Then
+                            ElseIf Mod3Category = "3" Then
                                 If ValueBlue.Count = 0 Then
-                                    RandmodR = 3
+                                    Mod3Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        RedRnd = rnd.Next(1, 10)
-                                    Loop While ValueBlue.Contains(RedRnd) = False
-                                    picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + RedRnd.ToString)
+                                        Mod3Rnd = rnd.Next(1, 10)
+                                    Loop While ValueBlue.Contains(Mod3Rnd) = False
+                                    picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod3Rnd.ToString)
                                 End If
                             End If
                         End If
@@ -1298,48 +1298,48 @@ WeaponRules:
                     ' This SMG takes no third mod.
                     picMod3.Image = My.Resources.None
                 ElseIf PrimRnd = "6" Then
-                    ' Picks one of four variants, each 1 in 4. YellowRnd is reused as the selector
+                    ' Picks one of four variants, each 1 in 4. Mod1Rnd is reused as the selector
                     ' because slot 1's item is replaced in every variant.
-                    YellowRnd = rnd.Next(1, 5)
-                    Select Case YellowRnd
+                    Mod1Rnd = rnd.Next(1, 5)
+                    Select Case Mod1Rnd
                         Case "1"
                             ' Variant 1 bars blue. Redraw codes are 1 purple, 2 yellow, 3 red, and
                             ' a retry sets the code back to 4 so this test holds again.
-                            If RandmodY = "4" Or RandmodR = "4" Then
+                            If Mod2Category = "4" Or Mod3Category = "4" Then
                                 If ValueBlue.Sum <> 0 Then sectiontrue = sectiontrue - 1
                                 If sectiontrue < 1 Then
                                     picMod2.Image = My.Resources.Empty
                                 Else
-                                    RandmodY = rnd.Next(1, 4)
-                                    If RandmodY = "1" Then
+                                    Mod2Category = rnd.Next(1, 4)
+                                    If Mod2Category = "1" Then
                                         If ValuePurple.Count = 0 Then
-                                            RandmodY = 4
+                                            Mod2Category = 4
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 6)
-                                            Loop While ValuePurple.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 6)
+                                            Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                         End If
-                                    ElseIf RandmodY = "2" Then
+                                    ElseIf Mod2Category = "2" Then
                                         If ValueYellow.Count = 0 Then
-                                            RandmodY = 4
+                                            Mod2Category = 4
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 8)
-                                            Loop While ValueYellow.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 8)
+                                            Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                         End If
-                                    ElseIf RandmodY = "3" Then
+                                    ElseIf Mod2Category = "3" Then
                                         If ValueRed.Count = 0 Then
-                                            RandmodY = 4
+                                            Mod2Category = 4
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 11)
-                                            Loop While ValueRed.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 11)
+                                            Loop While ValueRed.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
                                         End If
                                     End If
                                 End If
@@ -1348,37 +1348,37 @@ WeaponRules:
                                     picMod3.Image = My.Resources.Empty
                                 Else
                                     Do
-                                        RandmodR = rnd.Next(1, 4)
-                                    Loop While RandmodR = RandmodY
-                                    If RandmodR = "1" Then
+                                        Mod3Category = rnd.Next(1, 4)
+                                    Loop While Mod3Category = Mod2Category
+                                    If Mod3Category = "1" Then
                                         If ValuePurple.Count = 0 Then
-                                            RandmodR = 4
+                                            Mod3Category = 4
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 6)
-                                            Loop While ValuePurple.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 6)
+                                            Loop While ValuePurple.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod3Rnd.ToString)
                                         End If
-                                    ElseIf RandmodR = "2" Then
+                                    ElseIf Mod3Category = "2" Then
                                         If ValueYellow.Count = 0 Then
-                                            RandmodR = 4
+                                            Mod3Category = 4
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 8)
-                                            Loop While ValueYellow.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 8)
+                                            Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                                         End If
-                                    ElseIf RandmodR = "3" Then
+                                    ElseIf Mod3Category = "3" Then
                                         If ValueRed.Count = 0 Then
-                                            RandmodR = 4
+                                            Mod3Category = 4
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 11)
-                                            Loop While ValueRed.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("red_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 11)
+                                            Loop While ValueRed.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("red_" + Mod3Rnd.ToString)
                                         End If
                                     End If
                                 End If
@@ -1387,41 +1387,41 @@ WeaponRules:
                             picMod1.Image = My.Resources.gunmod_norseman1
                         Case "2"
                             ' Variant 2 bars red, with the same codes as the assault rifle rule.
-                            If RandmodY = "3" Or RandmodR = "3" Then
+                            If Mod2Category = "3" Or Mod3Category = "3" Then
                                 If ValueRed.Sum <> 0 Then sectiontrue = sectiontrue - 1
                                 If sectiontrue < 1 Then
                                     picMod2.Image = My.Resources.Empty
                                 Else
-                                    RandmodY = rnd.Next(1, 4)
-                                    If RandmodY = "1" Then
+                                    Mod2Category = rnd.Next(1, 4)
+                                    If Mod2Category = "1" Then
                                         If ValuePurple.Count = 0 Then
-                                            RandmodY = 3
+                                            Mod2Category = 3
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 6)
-                                            Loop While ValuePurple.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 6)
+                                            Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                         End If
-                                    ElseIf RandmodY = "2" Then
+                                    ElseIf Mod2Category = "2" Then
                                         If ValueYellow.Count = 0 Then
-                                            RandmodY = 3
+                                            Mod2Category = 3
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 8)
-                                            Loop While ValueYellow.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 8)
+                                            Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                         End If
-                                    ElseIf RandmodY = "3" Then
+                                    ElseIf Mod2Category = "3" Then
                                         If ValueBlue.Count = 0 Then
-                                            RandmodY = 3
+                                            Mod2Category = 3
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 10)
-                                            Loop While ValueBlue.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 10)
+                                            Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                         End If
                                     End If
                                 End If
@@ -1430,37 +1430,37 @@ WeaponRules:
                                     picMod3.Image = My.Resources.Empty
                                 Else
                                     Do
-                                        RandmodR = rnd.Next(1, 4)
-                                    Loop While RandmodR = RandmodY
-                                    If RandmodR = "1" Then
+                                        Mod3Category = rnd.Next(1, 4)
+                                    Loop While Mod3Category = Mod2Category
+                                    If Mod3Category = "1" Then
                                         If ValuePurple.Count = 0 Then
-                                            RandmodR = 3
+                                            Mod3Category = 3
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 6)
-                                            Loop While ValuePurple.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 6)
+                                            Loop While ValuePurple.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod3Rnd.ToString)
                                         End If
-                                    ElseIf RandmodR = "2" Then
+                                    ElseIf Mod3Category = "2" Then
                                         If ValueYellow.Count = 0 Then
-                                            RandmodR = 3
+                                            Mod3Category = 3
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 8)
-                                            Loop While ValueYellow.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 8)
+                                            Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                                         End If
-                                    ElseIf RandmodR = "3" Then
+                                    ElseIf Mod3Category = "3" Then
                                         If ValueBlue.Count = 0 Then
-                                            RandmodR = 3
+                                            Mod3Category = 3
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 10)
-                                            Loop While ValueBlue.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 10)
+                                            Loop While ValueBlue.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod3Rnd.ToString)
                                         End If
                                     End If
                                 End If
@@ -1469,41 +1469,41 @@ WeaponRules:
                         Case "3"
                             ' Variant 3 bars purple. Redraw codes are 1 yellow, 2 red, 3 blue, and
                             ' a retry sets the code back to 1.
-                            If RandmodY = "1" Or RandmodR = "1" Then
+                            If Mod2Category = "1" Or Mod3Category = "1" Then
                                 If ValuePurple.Sum <> 0 Then sectiontrue = sectiontrue - 1
                                 If sectiontrue < 1 Then
                                     picMod2.Image = My.Resources.Empty
                                 Else
-                                    RandmodY = rnd.Next(1, 4)
-                                    If RandmodY = "1" Then
+                                    Mod2Category = rnd.Next(1, 4)
+                                    If Mod2Category = "1" Then
                                         If ValueYellow.Count = 0 Then
-                                            RandmodY = 1
+                                            Mod2Category = 1
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 8)
-                                            Loop While ValueYellow.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 8)
+                                            Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                         End If
-                                    ElseIf RandmodY = "2" Then
+                                    ElseIf Mod2Category = "2" Then
                                         If ValueRed.Count = 0 Then
-                                            RandmodY = 1
+                                            Mod2Category = 1
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 11)
-                                            Loop While ValueRed.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 11)
+                                            Loop While ValueRed.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
                                         End If
-                                    ElseIf RandmodY = "3" Then
+                                    ElseIf Mod2Category = "3" Then
                                         If ValueBlue.Count = 0 Then
-                                            RandmodY = 1
+                                            Mod2Category = 1
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                PurpleRnd = rnd.Next(1, 10)
-                                            Loop While ValueBlue.Contains(PurpleRnd) = False
-                                            picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                                Mod2Rnd = rnd.Next(1, 10)
+                                            Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                            picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                         End If
                                     End If
                                 End If
@@ -1512,37 +1512,37 @@ WeaponRules:
                                     picMod3.Image = My.Resources.Empty
                                 Else
                                     Do
-                                        RandmodR = rnd.Next(1, 4)
-                                    Loop While RandmodR = RandmodY
-                                    If RandmodR = "1" Then
+                                        Mod3Category = rnd.Next(1, 4)
+                                    Loop While Mod3Category = Mod2Category
+                                    If Mod3Category = "1" Then
                                         If ValueYellow.Count = 0 Then
-                                            RandmodR = 1
+                                            Mod3Category = 1
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 8)
-                                            Loop While ValueYellow.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 8)
+                                            Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                                         End If
-                                    ElseIf RandmodR = "2" Then
+                                    ElseIf Mod3Category = "2" Then
                                         If ValueRed.Count = 0 Then
-                                            RandmodR = 1
+                                            Mod3Category = 1
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 11)
-                                            Loop While ValueRed.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("red_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 11)
+                                            Loop While ValueRed.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("red_" + Mod3Rnd.ToString)
                                         End If
-                                    ElseIf RandmodR = "3" Then
+                                    ElseIf Mod3Category = "3" Then
                                         If ValueBlue.Count = 0 Then
-                                            RandmodR = 1
+                                            Mod3Category = 1
                                             GoTo WeaponRules
                                         Else
                                             Do
-                                                RedRnd = rnd.Next(1, 10)
-                                            Loop While ValueBlue.Contains(RedRnd) = False
-                                            picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + RedRnd.ToString)
+                                                Mod3Rnd = rnd.Next(1, 10)
+                                            Loop While ValueBlue.Contains(Mod3Rnd) = False
+                                            picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod3Rnd.ToString)
                                         End If
                                     End If
                                 End If
@@ -1572,43 +1572,43 @@ WeaponRules:
 
                     ' Slot 1 becomes silencer below, so a non-red pick there first moves into slot
                     ' 2. Red in slot 2 is then redrawn with codes 1 purple, 2 yellow, 3 blue.
-                    If RandmodP = "1" Or RandmodP = "2" Or RandmodP = "4" Then
+                    If Mod1Category = "1" Or Mod1Category = "2" Or Mod1Category = "4" Then
                         picMod2.Image = picMod1.Image
                     End If
-                    If RandmodY = "3" Then
+                    If Mod2Category = "3" Then
                         If sectiontrue < 1 Then
                             picMod2.Image = My.Resources.Empty
                         Else
-                            RandmodY = rnd.Next(1, 4)
-                            If RandmodY = "1" Then
+                            Mod2Category = rnd.Next(1, 4)
+                            If Mod2Category = "1" Then
                                 If ValuePurple.Count = 0 Then
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 6)
-                                    Loop While ValuePurple.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 6)
+                                    Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                 End If
-                            ElseIf RandmodY = "2" Then
+                            ElseIf Mod2Category = "2" Then
                                 If ValueYellow.Count = 0 Then
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 8)
-                                    Loop While ValueYellow.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 8)
+                                    Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                 End If
-                            ElseIf RandmodY = "3" Then
+                            ElseIf Mod2Category = "3" Then
                                 If ValueBlue.Count = 0 Then
-                                    RandmodY = 3
+                                    Mod2Category = 3
                                     GoTo WeaponRules
                                 Else
                                     Do
-                                        PurpleRnd = rnd.Next(1, 10)
-                                    Loop While ValueBlue.Contains(PurpleRnd) = False
-                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                        Mod2Rnd = rnd.Next(1, 10)
+                                    Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                    picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                 End If
                             End If
                         End If
@@ -1632,43 +1632,43 @@ WeaponRules:
                     ' before it is overwritten, and the barred category in slot 2 is redrawn from
                     ' the other three. This one bars purple, with codes 1 yellow, 2 red, 3 blue.
                     Case "1"
-                        If RandmodP = "2" Or RandmodP = "3" Or RandmodP = "4" Then
+                        If Mod1Category = "2" Or Mod1Category = "3" Or Mod1Category = "4" Then
                             picMod2.Image = picMod1.Image
                         End If
-                        If RandmodY = "1" Then
+                        If Mod2Category = "1" Then
                             If sectiontrue < 1 Then
                                 picMod2.Image = My.Resources.Empty
                             Else
-                                RandmodY = rnd.Next(1, 4)
-                                If RandmodY = "1" Then
+                                Mod2Category = rnd.Next(1, 4)
+                                If Mod2Category = "1" Then
                                     If ValueYellow.Count = 0 Then
-                                        RandmodY = 1
+                                        Mod2Category = 1
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 8)
-                                        Loop While ValueYellow.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 8)
+                                        Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "2" Then
+                                ElseIf Mod2Category = "2" Then
                                     If ValueRed.Count = 0 Then
-                                        RandmodY = 1
+                                        Mod2Category = 1
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 11)
-                                        Loop While ValueRed.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 11)
+                                        Loop While ValueRed.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "3" Then
+                                ElseIf Mod2Category = "3" Then
                                     If ValueBlue.Count = 0 Then
-                                        RandmodY = 1
+                                        Mod2Category = 1
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 10)
-                                        Loop While ValueBlue.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 10)
+                                        Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                     End If
                                 End If
                             End If
@@ -1679,37 +1679,37 @@ WeaponRules:
                         ' Here slots 1 and 2 are fixed and slot 3 takes only yellow or blue. The
                         ' first yellow or blue pick, from slot 1 or else slot 2, is copied to slot
                         ' 3 before both are overwritten.
-                        If RandmodP = "2" Or RandmodP = "4" Then
+                        If Mod1Category = "2" Or Mod1Category = "4" Then
                             picMod3.Image = picMod1.Image
-                        ElseIf RandmodY = "2" Or RandmodY = "4" Then
+                        ElseIf Mod2Category = "2" Or Mod2Category = "4" Then
                             picMod3.Image = picMod2.Image
                         End If
                         ' Purple or red in slot 3 is redrawn. Next(1, 3) gives 1 for yellow or 2
                         ' for blue.
-                        If RandmodR = "1" Or RandmodR = "3" Then
+                        If Mod3Category = "1" Or Mod3Category = "3" Then
                             If sectiontrue < 1 Then
                                 picMod3.Image = My.Resources.Empty
                             Else
-                                RandmodR = rnd.Next(1, 3)
-                                If RandmodR = "1" Then
+                                Mod3Category = rnd.Next(1, 3)
+                                If Mod3Category = "1" Then
                                     If ValueYellow.Count = 0 Then
-                                        RandmodR = 1
+                                        Mod3Category = 1
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            RedRnd = rnd.Next(1, 8)
-                                        Loop While ValueYellow.Contains(RedRnd) = False
-                                        picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                            Mod3Rnd = rnd.Next(1, 8)
+                                        Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                        picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                                     End If
-                                ElseIf RandmodR = "2" Then
+                                ElseIf Mod3Category = "2" Then
                                     If ValueBlue.Count = 0 Then
-                                        RandmodR = 1
+                                        Mod3Category = 1
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            RedRnd = rnd.Next(1, 10)
-                                        Loop While ValueBlue.Contains(RedRnd) = False
-                                        picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + RedRnd.ToString)
+                                            Mod3Rnd = rnd.Next(1, 10)
+                                        Loop While ValueBlue.Contains(Mod3Rnd) = False
+                                        picMod3.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod3Rnd.ToString)
                                     End If
                                 End If
                             End If
@@ -1719,43 +1719,43 @@ WeaponRules:
                         picMod2.Image = My.Resources.ml_2
                     Case "3"
                         ' Bars yellow. Redraw codes are 1 purple, 2 red, 3 blue.
-                        If RandmodP = "1" Or RandmodP = "3" Or RandmodP = "4" Then
+                        If Mod1Category = "1" Or Mod1Category = "3" Or Mod1Category = "4" Then
                             picMod2.Image = picMod1.Image
                         End If
-                        If RandmodY = "2" Then
+                        If Mod2Category = "2" Then
                             If sectiontrue < 1 Then
                                 picMod2.Image = My.Resources.Empty
                             Else
-                                RandmodY = rnd.Next(1, 4)
-                                If RandmodY = "1" Then
+                                Mod2Category = rnd.Next(1, 4)
+                                If Mod2Category = "1" Then
                                     If ValuePurple.Count = 0 Then
-                                        RandmodY = 2
+                                        Mod2Category = 2
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 6)
-                                        Loop While ValuePurple.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 6)
+                                        Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "2" Then
+                                ElseIf Mod2Category = "2" Then
                                     If ValueRed.Count = 0 Then
-                                        RandmodY = 2
+                                        Mod2Category = 2
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 11)
-                                        Loop While ValueRed.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 11)
+                                        Loop While ValueRed.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "3" Then
+                                ElseIf Mod2Category = "3" Then
                                     If ValueBlue.Count = 0 Then
-                                        RandmodY = 2
+                                        Mod2Category = 2
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 10)
-                                        Loop While ValueBlue.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 10)
+                                        Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                     End If
                                 End If
                             End If
@@ -1764,43 +1764,43 @@ WeaponRules:
                         picMod3.Image = My.Resources.None
                     Case "4"
                         ' Bars blue. Redraw codes are 1 purple, 2 yellow, 3 red.
-                        If RandmodP = "1" Or RandmodP = "2" Or RandmodP = "3" Then
+                        If Mod1Category = "1" Or Mod1Category = "2" Or Mod1Category = "3" Then
                             picMod2.Image = picMod1.Image
                         End If
-                        If RandmodY = "4" Then
+                        If Mod2Category = "4" Then
                             If sectiontrue < 1 Then
                                 picMod2.Image = My.Resources.Empty
                             Else
-                                RandmodY = rnd.Next(1, 4)
-                                If RandmodY = "1" Then
+                                Mod2Category = rnd.Next(1, 4)
+                                If Mod2Category = "1" Then
                                     If ValuePurple.Count = 0 Then
-                                        RandmodY = 4
+                                        Mod2Category = 4
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 6)
-                                        Loop While ValuePurple.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 6)
+                                        Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "2" Then
+                                ElseIf Mod2Category = "2" Then
                                     If ValueYellow.Count = 0 Then
-                                        RandmodY = 4
+                                        Mod2Category = 4
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 8)
-                                        Loop While ValueYellow.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 8)
+                                        Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "3" Then
+                                ElseIf Mod2Category = "3" Then
                                     If ValueRed.Count = 0 Then
-                                        RandmodY = 4
+                                        Mod2Category = 4
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 11)
-                                        Loop While ValueRed.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 11)
+                                        Loop While ValueRed.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
                                     End If
                                 End If
                             End If
@@ -1812,35 +1812,35 @@ WeaponRules:
                         ' Slots 1 and 2 are fixed and slot 3 takes only purple or yellow, copied
                         ' first from slot 1 or slot 2. Red or blue in slot 3 is redrawn as 1
                         ' purple or 2 yellow.
-                        If RandmodP = "1" Or RandmodP = "2" Then
+                        If Mod1Category = "1" Or Mod1Category = "2" Then
                             picMod3.Image = picMod1.Image
-                        ElseIf RandmodY = "1" Or RandmodY = "2" Then
+                        ElseIf Mod2Category = "1" Or Mod2Category = "2" Then
                             picMod3.Image = picMod2.Image
                         End If
-                        If RandmodR = "3" Or RandmodR = "4" Then
+                        If Mod3Category = "3" Or Mod3Category = "4" Then
                             If sectiontrue < 1 Then
                                 picMod3.Image = My.Resources.Empty
                             Else
-                                RandmodR = rnd.Next(1, 3)
-                                If RandmodR = "1" Then
+                                Mod3Category = rnd.Next(1, 3)
+                                If Mod3Category = "1" Then
                                     If ValuePurple.Count = 0 Then
-                                        RandmodR = 3
+                                        Mod3Category = 3
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            RedRnd = rnd.Next(1, 6)
-                                        Loop While ValuePurple.Contains(RedRnd) = False
-                                        picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + RedRnd.ToString)
+                                            Mod3Rnd = rnd.Next(1, 6)
+                                        Loop While ValuePurple.Contains(Mod3Rnd) = False
+                                        picMod3.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod3Rnd.ToString)
                                     End If
-                                ElseIf RandmodR = "2" Then
+                                ElseIf Mod3Category = "2" Then
                                     If ValueYellow.Count = 0 Then
-                                        RandmodR = 3
+                                        Mod3Category = 3
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            RedRnd = rnd.Next(1, 8)
-                                        Loop While ValueYellow.Contains(RedRnd) = False
-                                        picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + RedRnd.ToString)
+                                            Mod3Rnd = rnd.Next(1, 8)
+                                        Loop While ValueYellow.Contains(Mod3Rnd) = False
+                                        picMod3.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod3Rnd.ToString)
                                     End If
                                 End If
                             End If
@@ -1850,43 +1850,43 @@ WeaponRules:
                         picMod2.Image = My.Resources.ml_6
                     Case "6"
                         ' Bars yellow. Redraw codes are 1 purple, 2 red, 3 blue.
-                        If RandmodP = "1" Or RandmodP = "3" Or RandmodP = "4" Then
+                        If Mod1Category = "1" Or Mod1Category = "3" Or Mod1Category = "4" Then
                             picMod2.Image = picMod1.Image
                         End If
-                        If RandmodY = "2" Then
+                        If Mod2Category = "2" Then
                             If sectiontrue < 1 Then
                                 picMod2.Image = My.Resources.Empty
                             Else
-                                RandmodY = rnd.Next(1, 4)
-                                If RandmodY = "1" Then
+                                Mod2Category = rnd.Next(1, 4)
+                                If Mod2Category = "1" Then
                                     If ValuePurple.Count = 0 Then
-                                        RandmodY = 2
+                                        Mod2Category = 2
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 6)
-                                        Loop While ValuePurple.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 6)
+                                        Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "2" Then
+                                ElseIf Mod2Category = "2" Then
                                     If ValueRed.Count = 0 Then
-                                        RandmodY = 2
+                                        Mod2Category = 2
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 11)
-                                        Loop While ValueRed.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 11)
+                                        Loop While ValueRed.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "3" Then
+                                ElseIf Mod2Category = "3" Then
                                     If ValueBlue.Count = 0 Then
-                                        RandmodY = 2
+                                        Mod2Category = 2
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 10)
-                                        Loop While ValueBlue.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 10)
+                                        Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                     End If
                                 End If
                             End If
@@ -1896,43 +1896,43 @@ WeaponRules:
                         picMod3.Image = My.Resources.None
                     Case "7"
                         ' Bars blue. Redraw codes are 1 purple, 2 yellow, 3 red.
-                        If RandmodP = "1" Or RandmodP = "2" Or RandmodP = "3" Then
+                        If Mod1Category = "1" Or Mod1Category = "2" Or Mod1Category = "3" Then
                             picMod2.Image = picMod1.Image
                         End If
-                        If RandmodY = "4" Then
+                        If Mod2Category = "4" Then
                             If sectiontrue < 1 Then
                                 picMod2.Image = My.Resources.Empty
                             Else
-                                RandmodY = rnd.Next(1, 4)
-                                If RandmodY = "1" Then
+                                Mod2Category = rnd.Next(1, 4)
+                                If Mod2Category = "1" Then
                                     If ValuePurple.Count = 0 Then
-                                        RandmodY = 4
+                                        Mod2Category = 4
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 6)
-                                        Loop While ValuePurple.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 6)
+                                        Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "2" Then
+                                ElseIf Mod2Category = "2" Then
                                     If ValueYellow.Count = 0 Then
-                                        RandmodY = 4
+                                        Mod2Category = 4
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 8)
-                                        Loop While ValueYellow.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 8)
+                                        Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "3" Then
+                                ElseIf Mod2Category = "3" Then
                                     If ValueRed.Count = 0 Then
-                                        RandmodY = 4
+                                        Mod2Category = 4
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 11)
-                                        Loop While ValueRed.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 11)
+                                        Loop While ValueRed.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("red_" + Mod2Rnd.ToString)
                                     End If
                                 End If
                             End If
@@ -1942,43 +1942,43 @@ WeaponRules:
                         picMod3.Image = My.Resources.None
                     Case "8"
                         ' Bars red. Redraw codes are 1 purple, 2 yellow, 3 blue.
-                        If RandmodP = "1" Or RandmodP = "2" Or RandmodP = "4" Then
+                        If Mod1Category = "1" Or Mod1Category = "2" Or Mod1Category = "4" Then
                             picMod2.Image = picMod1.Image
                         End If
-                        If RandmodY = "3" Then
+                        If Mod2Category = "3" Then
                             If sectiontrue < 1 Then
                                 picMod2.Image = My.Resources.Empty
                             Else
-                                RandmodY = rnd.Next(1, 4)
-                                If RandmodY = "1" Then
+                                Mod2Category = rnd.Next(1, 4)
+                                If Mod2Category = "1" Then
                                     If ValuePurple.Count = 0 Then
-                                        RandmodY = 3
+                                        Mod2Category = 3
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 6)
-                                        Loop While ValuePurple.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 6)
+                                        Loop While ValuePurple.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("purple_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "2" Then
+                                ElseIf Mod2Category = "2" Then
                                     If ValueYellow.Count = 0 Then
-                                        RandmodY = 3
+                                        Mod2Category = 3
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 8)
-                                        Loop While ValueYellow.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 8)
+                                        Loop While ValueYellow.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("yellow_" + Mod2Rnd.ToString)
                                     End If
-                                ElseIf RandmodY = "3" Then
+                                ElseIf Mod2Category = "3" Then
                                     If ValueBlue.Count = 0 Then
-                                        RandmodY = 3
+                                        Mod2Category = 3
                                         GoTo WeaponRules
                                     Else
                                         Do
-                                            PurpleRnd = rnd.Next(1, 10)
-                                        Loop While ValueBlue.Contains(PurpleRnd) = False
-                                        picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + PurpleRnd.ToString)
+                                            Mod2Rnd = rnd.Next(1, 10)
+                                        Loop While ValueBlue.Contains(Mod2Rnd) = False
+                                        picMod2.Image = My.Resources.ResourceManager.GetObject("blue_" + Mod2Rnd.ToString)
                                     End If
                                 End If
                             End If
