@@ -1,5 +1,4 @@
 Partial Public Class Form2
-    Inherits Form
 
 #Region "Mod Images"
 

@@ -1,5 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Clears a fixed list of thirteen picks across mods, secondaries, grenades and both character

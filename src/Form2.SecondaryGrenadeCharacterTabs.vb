@@ -1,5 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Ordinary secondary picks are counted in SecNo, which the TabPage15 mouse-move handler

@@ -1,5 +1,4 @@
 Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Handles the form's Load event, which WinForms raises once per form instance, before the form
